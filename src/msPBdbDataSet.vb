@@ -1,0 +1,2 @@
+Partial Class msPBdbDataSet
+End Class
