@@ -76,7 +76,7 @@ Public Class addContact
 
             contact.contactreload()
 
-            Register.Show()
+            Health.Show()
 
             Me.Close()
         Catch ex As Exception

@@ -363,6 +363,21 @@ Partial Public Class msDataDataSet
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub laborTBRowChangeEventHandler(ByVal sender As Object, ByVal e As laborTBRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub partusedRowChangeEventHandler(ByVal sender As Object, ByVal e As partusedRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub scheduleRowChangeEventHandler(ByVal sender As Object, ByVal e As scheduleRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub safetymanagementRowChangeEventHandler(ByVal sender As Object, ByVal e As safetymanagementRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub witnessRowChangeEventHandler(ByVal sender As Object, ByVal e As witnessRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

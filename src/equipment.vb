@@ -1,0 +1,6 @@
+' SCAFFOLD (issue 10): replaced by the real form.
+Public Class equipment
+    Inherits System.Windows.Forms.Form
+    Public Sub merefresh()
+    End Sub
+End Class

@@ -1,0 +1,99 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+''' <summary>
+''' Starts the SQL Server stand-in once for the whole run, on a fresh data folder and the port that
+''' App.config names, and stops it at the end.
+''' </summary>
+Public Class ServerFixture
+    Implements IDisposable
+
+    Public Shared ReadOnly Root As String = FindRoot()
+    Private ReadOnly server As Process
+    Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "ms-tests-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(dataFolder)
+        Dim port = New SqlConnectionStringBuilder(My.MySettings.Default.msDataConnectionString).DataSource.Split(","c)(1)
+        Dim exe = Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe")
+        Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""", exe, port, dataFolder, Path.Combine(Root, "src", "Data"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        server = Process.Start(info)
+        Do
+            Dim line = server.StandardOutput.ReadLine()
+            If line Is Nothing Then Throw New InvalidOperationException("the SQL Server stand-in did not start")
+            If line.StartsWith("listening") Then Exit Do
+        Loop
+        Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Documents"))
+    End Sub
+
+    Private Shared Function FindRoot() As String
+        Dim dir = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(dir, "MaintainanceScheduler.sln"))
+            dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        Return dir
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        server.Kill()
+        server.WaitForExit()
+        Directory.Delete(dataFolder, True)
+    End Sub
+End Class
+
+<CollectionDefinition("program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ServerFixture)
+End Class
+
+''' <summary>The program's forms, its databases and its message boxes, as a test reaches them.</summary>
+Public Module Program
+
+    ''' <summary>The program's own default form instances (My.Forms).</summary>
+    Public ReadOnly Property Forms As My.MyProject.MyForms
+        Get
+            Return My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Runs a query on one of the program's databases, by its My.Settings connection name.</summary>
+    Public Function Query(setting As String, sql As String, ParamArray values() As Object) As DataTable
+        Using connection As New SqlConnection(CStr(My.MySettings.Default(setting)))
+            Dim command As New SqlCommand(sql, connection)
+            For i = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim table As New DataTable
+            Call New SqlDataAdapter(command).Fill(table)
+            Return table
+        End Using
+    End Function
+
+    ''' <summary>Runs action, closes every message box it shows, and returns their texts.</summary>
+    Public Function Answer(action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                    box.Close()
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return texts
+    End Function
+
+    ''' <summary>Closes every form the program has open, so the next test starts from fresh instances.</summary>
+    Public Sub CloseAll()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Module
