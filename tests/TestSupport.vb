@@ -13,8 +13,12 @@ Public Class ServerFixture
     Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "ms-tests-" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
+        ' Under the test host the program's settings don't read this assembly's copy of App.config: hand them its strings.
+        For Each setting As System.Configuration.ConnectionStringSettings In System.Configuration.ConfigurationManager.ConnectionStrings
+            If setting.Name.StartsWith("MaintainanceScheduler.My.MySettings.") Then Global.MaintainanceScheduler.My.MySettings.Default(setting.Name.Substring(36)) = setting.ConnectionString
+        Next
         Directory.CreateDirectory(dataFolder)
-        Dim port = New SqlConnectionStringBuilder(My.MySettings.Default.msDataConnectionString).DataSource.Split(","c)(1)
+        Dim port = New SqlConnectionStringBuilder(Global.MaintainanceScheduler.My.MySettings.Default.msDataConnectionString).DataSource.Split(","c)(1)
         Dim exe = Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe")
         Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""", exe, port, dataFolder, Path.Combine(Root, "src", "Data"))) With {
             .UseShellExecute = False, .RedirectStandardOutput = True}
@@ -48,18 +52,18 @@ Public Class ProgramCollection
 End Class
 
 ''' <summary>The program's forms, its databases and its message boxes, as a test reaches them.</summary>
-Public Module Program
+Friend Module Program
 
     ''' <summary>The program's own default form instances (My.Forms).</summary>
-    Public ReadOnly Property Forms As My.MyProject.MyForms
+    Public ReadOnly Property Forms As Global.MaintainanceScheduler.My.MyProject.MyForms
         Get
-            Return My.MyProject.Forms
+            Return Global.MaintainanceScheduler.My.MyProject.Forms
         End Get
     End Property
 
     ''' <summary>Runs a query on one of the program's databases, by its My.Settings connection name.</summary>
     Public Function Query(setting As String, sql As String, ParamArray values() As Object) As DataTable
-        Using connection As New SqlConnection(CStr(My.MySettings.Default(setting)))
+        Using connection As New SqlConnection(CStr(Global.MaintainanceScheduler.My.MySettings.Default(setting)))
             Dim command As New SqlCommand(sql, connection)
             For i = 0 To values.Length - 1
                 command.Parameters.AddWithValue("@p" & i, values(i))
@@ -89,6 +93,30 @@ Public Module Program
         End Try
         Return texts
     End Function
+
+    ''' <summary>Runs action; answers each file dialog it shows with path (Nothing cancels it), as a user types it and clicks its button.</summary>
+    Public Sub Choose(path As String, action As Action)
+        Dim timer As New Timer With {.Interval = 50}
+        Dim field = Function(o As Object, name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+        AddHandler timer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                    Dim dialog = box.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                    If path Is Nothing Then
+                        CType(field(dialog, "cancelButton"), Button).PerformClick()
+                    Else
+                        CType(field(dialog, "fileNameComboBox"), ComboBox).Text = path
+                        CType(field(dialog, "openSaveButton"), Button).PerformClick()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
 
     ''' <summary>Closes every form the program has open, so the next test starts from fresh instances.</summary>
     Public Sub CloseAll()
