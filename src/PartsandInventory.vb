@@ -1,6 +1,18 @@
-' SCAFFOLD (issue 9): replaced by the real form.
 Public Class PartsandInventory
-    Inherits System.Windows.Forms.Form
+
+    Private Sub PartsandInventory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.PartsTableAdapter.Fill(Me.PartsDataSet.parts)
+    End Sub
+
     Public Sub reloadform()
+        Me.PartsTableAdapter.Fill(Me.PartsDataSet.parts)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        AddNewPart.Show()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Inventory_viewer.Show()
     End Sub
 End Class

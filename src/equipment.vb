@@ -1,6 +1,34 @@
-' SCAFFOLD (issue 10): replaced by the real form.
 Public Class equipment
-    Inherits System.Windows.Forms.Form
+
+    Private Sub equipment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.EquipmentsTableAdapter.Fill(Me.EquipmentDBDataSet.equipments)
+        Me.NotesTableAdapter.Fill(Me.EquipmentDBDataSet.notes)
+    End Sub
+
     Public Sub merefresh()
+        Me.NotesTableAdapter.Fill(Me.EquipmentDBDataSet.notes)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        EquipmentsTableAdapter.Insert(refidbox.Text, descriptionbox.Text, manufacturerbox.Text, modelbox.Text, serialbox.Text, assignedtobox.Text, locationbox.Text, safetybox.Text, buildingbox.Text, roombox.Text, accountbox.Text, classificationbox.Text, vendorbox.Text, meterreadingbox.Text, metertypebox.Text)
+        Me.EquipmentsTableAdapter.Fill(Me.EquipmentDBDataSet.equipments)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        EquipmentsTableAdapter.UpdateQuery(descriptionbox.Text, manufacturerbox.Text, modelbox.Text, serialbox.Text, assignedtobox.Text, locationbox.Text, safetybox.Text, buildingbox.Text, roombox.Text, accountbox.Text, classificationbox.Text, vendorbox.Text, meterreadingbox.Text, metertypebox.Text, refidbox.Text)
+        Me.EquipmentsTableAdapter.Fill(Me.EquipmentDBDataSet.equipments)
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Try
+            EquipmentsTableAdapter.DeleteQuery(DataGridView1.CurrentRow.Cells(0).Value.ToString)
+            Me.EquipmentsTableAdapter.Fill(Me.EquipmentDBDataSet.equipments)
+        Catch ex As Exception
+            MsgBox("Please Make a Selection first")
+        End Try
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        newlog.Show()
     End Sub
 End Class

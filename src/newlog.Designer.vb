@@ -133,7 +133,7 @@ Partial Class newlog
         '
         'EquipmentsBindingSource
         '
-        Me.EquipmentsBindingSource.DataMember = "notes"
+        Me.EquipmentsBindingSource.DataMember = "equipments"
         Me.EquipmentsBindingSource.DataSource = Me.EquipmentDBDataSet
         '
         'EquipmentDBDataSet
