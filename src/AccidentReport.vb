@@ -53,7 +53,7 @@ Partial Public Class AccidentReport
         newaccident.hiredate = hiredatebox.Value
         newaccident.accidenttype = accidenttypebox.Text
         newaccident.workstatus = workstatusbox.Text
-        newaccident.accidenttype = accidenttypebox.Text
+        newaccident.damagenature = damagenaturebox.Text
         newaccident.equipmentdamage = equipmentdamagebox.Text
         ' Incident date is stored from the picker's display text, so the stored form follows the
         ' picker's Format setting.

@@ -1,0 +1,53 @@
+<Collection("program")>
+Public Class SafetyTests
+    Implements IDisposable
+
+    <Fact>
+    Public Sub ReportingAnAccidentSavesItsSafetyRow()
+        Dim refid = Guid.NewGuid().ToString("N")
+        Dim form = Forms.AccidentReport
+        form.Show()
+        form.refidbox.Text = refid
+        form.namebox.Text = "Ann Lee"
+        form.agebox.Text = "41"
+        form.TabControl1.SelectedTab = form.TabPage6
+        Assert.Equal({"Accident Succefully Reported"}, Answer(Sub() form.Button1.PerformClick()))
+        Dim row = Query("msDataConnectionString", "SELECT * FROM safetymanagement WHERE refid = @p0", refid).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal({"Ann Lee", "41", "First Aid", "Personal", "Returned"},
+                     {row("name"), row("age"), row("accidenttype"), row("damagenature"), row("workstatus")})
+    End Sub
+
+    <Fact>
+    Public Sub TheLinkOpensAWitnessReportInsteadWhichSavesAWitnessRow()
+        Dim accident = Forms.AccidentReport
+        accident.Show()
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(accident.LinkLabel2, {New LinkLabelLinkClickedEventArgs(accident.LinkLabel2.Links(0))})
+        Assert.True(accident.IsDisposed)
+        Dim form = Forms.witnessreports
+        Assert.True(form.Visible)
+        Dim name = Guid.NewGuid().ToString("N")
+        form.witnamebox.Text = name
+        form.reporttypebox.Text = "Near Miss"
+        form.firsthandbox.Text = "No"
+        form.sourceofinfobox.Text = "the foreman"
+        form.harmingequipmentbox.Text = "forklift"
+        Assert.Equal({"Witness Report Saved"}, Answer(Sub() form.Button1.PerformClick()))
+        Dim row = Query("msDataConnectionString", "SELECT * FROM witness WHERE witname = @p0", name).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal({"Near Miss", "No", "the foreman", "forklift", form.datereportedbox.Text},
+                     {row("witnessreporttype"), row("witnessfirsthandview"), row("witsourceofinfo"), row("harmingequipment"), row("witdatereported")})
+    End Sub
+
+    <Fact>
+    Public Sub TheMenuOpensTheWitnessReportBesideTheAccidentReport()
+        Dim accident = Forms.AccidentReport
+        accident.Show()
+        accident.WitnessReportToolStripMenuItem.PerformClick()
+        Assert.True(Forms.witnessreports.Visible)
+        Assert.True(accident.Visible)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
