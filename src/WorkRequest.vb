@@ -35,13 +35,13 @@ Public Class WorkRequest
     End Sub
 
     Private Sub DataGridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.Click
-        ' Cell indexes follow the column order in the designer's Columns.AddRange, so reordering
-        ' or inserting grid columns shifts every field filled here.
+        ' Cell indexes follow the column order in the designer's Columns.AddRange; the fields the
+        ' grid has no column for are read from the bound row by the table's column index.
         Me.refidbox.Text = Me.DataGridView1.CurrentRow.Cells(0).Value.ToString
         Me.downtimebox.Text = Me.DataGridView1.CurrentRow.Cells(1).Value.ToString
         Me.descriptionbox.Text = Me.DataGridView1.CurrentRow.Cells(2).Value.ToString
         Me.requestby.Text = Me.DataGridView1.CurrentRow.Cells(3).Value.ToString
-        Me.requestdatebox.AccessibleDescription = Me.DataGridView1.CurrentRow.Cells(4).Value.ToString
+        Me.requestdatebox.Text = Me.DataGridView1.CurrentRow.Cells(4).Value.ToString
         Me.classificationbox.Text = Me.DataGridView1.CurrentRow.Cells(5).Value.ToString
         Me.safetyinstructionbox.Text = Me.DataGridView1.CurrentRow.Cells(6).Value.ToString
         Me.equipmentbox.Text = Me.DataGridView1.CurrentRow.Cells(7).Value.ToString
@@ -63,14 +63,17 @@ Public Class WorkRequest
         ' CDate parses the cell text with the current culture and throws if the text is not a
         ' date.
         Me.Startdatbox.Value = CDate(Me.DataGridView1.CurrentRow.Cells(11).Value.ToString)
-        Me.Starttimebox.Text = Me.DataGridView1.CurrentRow.Cells(12).Value.ToString
-        Me.responsibleManager.Text = Me.DataGridView1.CurrentRow.Cells(13).Value.ToString
-        Me.completedDate.Text = Me.DataGridView1.CurrentRow.Cells(14).Value.ToString
-        Me.CompletedBY.Text = Me.DataGridView1.CurrentRow.Cells(15).Value.ToString
-        Me.TimeHRS.Text = Me.DataGridView1.CurrentRow.Cells(16).Value.ToString
-        Me.TimeMINS.Text = Me.DataGridView1.CurrentRow.Cells(17).Value.ToString
-        Me.MeterValuebox.Text = Me.DataGridView1.CurrentRow.Cells(18).Value.ToString
-        Me.statusbox.Text = Me.DataGridView1.CurrentRow.Cells(19).Value.ToString
+        Me.enddatebox.Text = Me.DataGridView1.CurrentRow.Cells(12).Value.ToString
+        Me.assignedtobox.Text = Me.DataGridView1.CurrentRow.Cells(13).Value.ToString
+        Me.Endtime.Text = Me.DataGridView1.CurrentRow.Cells(14).Value.ToString
+        Me.Starttimebox.Text = Me.DataGridView1.CurrentRow.Cells(15).Value.ToString
+        Me.responsibleManager.Text = Me.DataGridView1.CurrentRow.Cells(16).Value.ToString
+        Me.completedDate.Text = Me.DataGridView1.CurrentRow.DataBoundItem(17).ToString
+        Me.CompletedBY.Text = Me.DataGridView1.CurrentRow.DataBoundItem(18).ToString
+        Me.TimeHRS.Text = Me.DataGridView1.CurrentRow.DataBoundItem(19).ToString
+        Me.TimeMINS.Text = Me.DataGridView1.CurrentRow.DataBoundItem(20).ToString
+        Me.MeterValuebox.Text = Me.DataGridView1.CurrentRow.DataBoundItem(21).ToString
+        Me.statusbox.Text = Me.DataGridView1.CurrentRow.DataBoundItem(22).ToString
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -90,7 +93,7 @@ Public Class WorkRequest
             End If
             ' The arguments are positional, so their order must follow the query's parameter
             ' order, not the form layout.
-            Me.WorkRequestTBTableAdapter.UpdateQuery(Me.downtimebox.Text, Me.descriptionbox.Text, Me.requestby.Text, Me.requestdatebox.Text, Me.classificationbox.Text, Me.safetyinstructionbox.Text, Me.equipmentbox.Text, CStr(tyype), Me.detailsbox.Text, Me.commentsbox.Text, Me.Startdatbox.Text, Me.Starttimebox.Text, Me.assignedtobox.Text, Me.Endtime.Text, Me.Starttimebox.Text, Me.responsibleManager.Text, Me.completedDate.Text, Me.CompletedBY.Text, Me.TimeHRS.Text, Me.TimeMINS.Text, Me.MeterValuebox.Text, Me.statusbox.Text, Me.refidbox.Text)
+            Me.WorkRequestTBTableAdapter.UpdateQuery(Me.downtimebox.Text, Me.descriptionbox.Text, Me.requestby.Text, Me.requestdatebox.Text, Me.classificationbox.Text, Me.safetyinstructionbox.Text, Me.equipmentbox.Text, CStr(tyype), Me.detailsbox.Text, Me.commentsbox.Text, Me.Startdatbox.Text, Me.enddatebox.Text, Me.assignedtobox.Text, Me.Endtime.Text, Me.Starttimebox.Text, Me.responsibleManager.Text, Me.completedDate.Text, Me.CompletedBY.Text, Me.TimeHRS.Text, Me.TimeMINS.Text, Me.MeterValuebox.Text, Me.statusbox.Text, Me.refidbox.Text)
             ' Refill only after the write succeeds, so the grid shows what was stored. An
             ' exception skips both reloads.
             mereload()
