@@ -237,6 +237,7 @@ Partial Class PhoneBook
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -253,7 +254,7 @@ Partial Class PhoneBook
         'PhoneBookBindingSource
         '
         Me.PhoneBookBindingSource.DataMember = "PhoneBook"
-        Me.PhoneBookBindingSource.DataSource = Me.MsPBdbDataSetBindingSource
+        Me.PhoneBookBindingSource.DataSource = Me.MsPBdbDataSet
         '
         'MsPBdbDataSetBindingSource
         '

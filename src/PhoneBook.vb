@@ -37,7 +37,8 @@ Public Class PhoneBook
         ' The contact ID goes last, after the sixteen field values, matching the parameter order
         ' of UpdateQuery.
         PhoneBookTableAdapter.UpdateQuery(acctbox.Text, companybox.Text, firstnamebox.Text, lastnamebox.Text, titlebox.Text, addressbox.Text, citybox.Text, statebox.Text, zipbox.Text, phonenobox.Text, faxbox.Text, emailbox.Text, websitebox.Text, altphonebox.Text, altemailbox.Text, altaddbox.Text, contactidbox.Text)
-        Me.PhoneBookTableAdapter.Update(Me.MsPBdbDataSet.PhoneBook)
+        ' UpdateQuery has stored the row; the adapter has no UpdateCommand, so the edited cells are only accepted.
+        Me.MsPBdbDataSet.PhoneBook.AcceptChanges()
 
 
     End Sub

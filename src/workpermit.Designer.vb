@@ -226,6 +226,7 @@ Partial Class workpermit
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -264,7 +265,7 @@ Partial Class workpermit
         'HotpermitBindingSource
         '
         Me.HotpermitBindingSource.DataMember = "hotpermit"
-        Me.HotpermitBindingSource.DataSource = Me.MsPermitDbDataSetBindingSource
+        Me.HotpermitBindingSource.DataSource = Me.MsPermitDbDataSet
         '
         'TabPage2
         '
