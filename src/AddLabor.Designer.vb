@@ -55,6 +55,7 @@ Partial Class AddLabor
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -93,7 +94,7 @@ Partial Class AddLabor
         'LaborTBBindingSource
         '
         Me.LaborTBBindingSource.DataMember = "laborTB"
-        Me.LaborTBBindingSource.DataSource = Me.MsDataDataSetBindingSource
+        Me.LaborTBBindingSource.DataSource = Me.MsDataDataSet
         '
         'MsDataDataSetBindingSource
         '

@@ -18,7 +18,7 @@ Public Class NewSchedule
         Me.Cursor = Cursors.WaitCursor
         Dim i As msDataDataSet.scheduleRow
         i = MsDataDataSet.schedule.NewRow
-        ' Only these four texts set status. Any other frequency text leaves it Nothing.
+        ' Only the list's seven texts set status. Any other frequency text leaves it Nothing.
         Select Case frequencybox.Text
             Case "Daily"
                 status = "Daily"
@@ -28,6 +28,8 @@ Public Class NewSchedule
                 status = "Monthly"
             Case "Yearly"
                 status = "Yearly"
+            Case "Every XX Days", "Every XX Weeks", "Every XX Years"
+                status = frequencybox.Text
         End Select
 
         ' No separator is inserted, so a count of 3 and "Days" are stored as "3Days".

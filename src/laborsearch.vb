@@ -1,5 +1,18 @@
-' SCAFFOLD (issue 6): replaced by the real form.
 Public Class laborsearch
-    Inherits System.Windows.Forms.Form
     Public taskidf As String
+
+    Private Sub laborsearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.ContactTableAdapter.Fill(Me.MsHRDataSet.contact)
+    End Sub
+
+    Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
+        ' Cells by column order: 0 refid, 1 name, 2 position (the labour row's title).
+        Me.MsDataDataSet.laborTB.AddlaborTBRow(taskidf, DataGridView1.CurrentRow.Cells(0).Value.ToString, DataGridView1.CurrentRow.Cells(1).Value.ToString, DataGridView1.CurrentRow.Cells(2).Value.ToString)
+        Me.LaborTBTableAdapter.Update(Me.MsDataDataSet.laborTB)
+        AddLabor.merefresh()
+    End Sub
+
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        Me.Close()
+    End Sub
 End Class
