@@ -89,7 +89,7 @@ Partial Class documents
         'DocumentinfoBindingSource
         '
         Me.DocumentinfoBindingSource.DataMember = "documentinfo"
-        Me.DocumentinfoBindingSource.DataSource = Me.MsHRDataSetBindingSource
+        Me.DocumentinfoBindingSource.DataSource = Me.MsHRDataSet
         '
         'MsHRDataSetBindingSource
         '
