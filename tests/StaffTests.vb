@@ -7,11 +7,6 @@ Public Class StaffTests
 
     Private Const HR = "msContactConnectionString"
 
-    Public Sub New()
-        ' The program copies documents beside Application.ExecutablePath, which here is the test host's exe, not the test dll.
-        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "Data", "Documents"))
-    End Sub
-
     Private Shared Function NewId() As String
         Return "T-" & Guid.NewGuid().ToString("N")
     End Function

@@ -10,6 +10,8 @@ Public Class ServerFixture
 
     Public Shared ReadOnly Root As String = FindRoot()
     Private ReadOnly server As Process
+    Private ReadOnly programData As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "Data")
+    Private madeProgramData As Boolean
     Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "ms-tests-" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
@@ -28,7 +30,11 @@ Public Class ServerFixture
             If line Is Nothing Then Throw New InvalidOperationException("the SQL Server stand-in did not start")
             If line.StartsWith("listening") Then Exit Do
         Loop
-        Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Documents"))
+        ' The program keeps documents in Data\Documents beside Application.ExecutablePath: here the test host's exe.
+        If Not Directory.Exists(programData) Then
+            Directory.CreateDirectory(Path.Combine(programData, "Documents"))
+            madeProgramData = True
+        End If
     End Sub
 
     Private Shared Function FindRoot() As String
@@ -43,6 +49,7 @@ Public Class ServerFixture
         server.Kill()
         server.WaitForExit()
         Directory.Delete(dataFolder, True)
+        If madeProgramData Then Directory.Delete(programData, True)
     End Sub
 End Class
 
