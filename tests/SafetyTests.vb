@@ -21,8 +21,7 @@ Public Class SafetyTests
     Public Sub TheLinkOpensAWitnessReportInsteadWhichSavesAWitnessRow()
         Dim accident = Forms.AccidentReport
         accident.Show()
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(accident.LinkLabel2, {New LinkLabelLinkClickedEventArgs(accident.LinkLabel2.Links(0))})
+        ClickLink(accident.LinkLabel2)
         Assert.True(accident.IsDisposed)
         Dim form = Forms.witnessreports
         Assert.True(form.Visible)

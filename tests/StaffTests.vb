@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-
 <Collection("program")>
 Public Class StaffTests
     Implements IDisposable
@@ -26,10 +23,6 @@ Public Class StaffTests
     Private Shared Function TempFile(extension As String) As String
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
     End Function
-
-    Private Shared Sub ClickLink(link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
 
     <Fact>
     Public Sub AddingAPersonSavesTheChosenPhotoRefreshesTheListAndOpensTheirHealthRecord()

@@ -132,3 +132,15 @@ Friend Module Program
         Next
     End Sub
 End Module
+
+''' <summary>A user's clicks on a link or on a grid row, which have no PerformClick.</summary>
+Friend Module Clicks
+    Public Sub ClickLink(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    Public Sub ClickRow(grid As DataGridView, column As Integer, value As String)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) value.Equals(r.Cells(column).Value)).Cells(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+End Module

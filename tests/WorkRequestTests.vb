@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Collection("program")>
 Public Class WorkRequestTests
     Implements IDisposable
@@ -7,11 +5,6 @@ Public Class WorkRequestTests
     Private Shared Function Stored(refid As String) As DataTable
         Return Query("msWRdbConnectionString", "SELECT * FROM WorkRequestTB WHERE refid = @p0", refid)
     End Function
-
-    ' Raises a control's event as a user's click does (the grid's Click, a link's LinkClicked).
-    Private Shared Sub Raise(control As Control, method As String, e As EventArgs)
-        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
-    End Sub
 
     Private Shared Function Screen() As WorkRequest
         Forms.Home.Show()
@@ -21,7 +14,7 @@ Public Class WorkRequestTests
 
     ' Walks the wizard from WorkRequest's "New Work Order" link: fills step one, Next, fills step two, saves.
     Private Shared Function Request(refid As String, worktype As Integer) As List(Of String)
-        Raise(Screen().LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+        ClickLink(Screen().LinkLabel1)
         Dim one = Forms.NewWorkRequest
         one.refidbox.Text = refid
         one.downtimebox.Text = "2 hours"
@@ -58,8 +51,7 @@ Public Class WorkRequestTests
         Screen().Button1.PerformClick()
         Dim form = Screen()
         Dim grid = form.DataGridView1
-        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = refid).Cells(0)
-        Raise(grid, "OnClick", EventArgs.Empty)
+        ClickRow(grid, 0, refid)
         For Each page As TabPage In form.TabControl1.TabPages
             form.TabControl1.SelectedTab = page
         Next
@@ -134,7 +126,7 @@ Public Class WorkRequestTests
     Public Sub TheWorkReportListsTheRequests()
         Dim refid = Guid.NewGuid().ToString()
         Request(refid, 1)
-        Raise(Screen().LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+        ClickLink(Screen().LinkLabel2)
         Dim grid = Forms.Work_Report_Viewer.ReportViewer1.Grids(0)
         Assert.Contains(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("refid").Value) = refid)
     End Sub
