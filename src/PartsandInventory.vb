@@ -1,7 +1,7 @@
 Public Class PartsandInventory
 
     Private Sub PartsandInventory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.PartsTableAdapter.Fill(Me.PartsDataSet.parts)
+        reloadform()
     End Sub
 
     Public Sub reloadform()

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class contact
     Private Sub contact_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.ContactTableAdapter.Fill(Me.MsHRDataSet.contact)
+        contactreload()
         Me.QualificationTableAdapter.Fill(Me.MsHRDataSet.qualification)
     End Sub
 

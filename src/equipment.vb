@@ -2,7 +2,7 @@ Public Class equipment
 
     Private Sub equipment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.EquipmentsTableAdapter.Fill(Me.EquipmentDBDataSet.equipments)
-        Me.NotesTableAdapter.Fill(Me.EquipmentDBDataSet.notes)
+        merefresh()
     End Sub
 
     Public Sub merefresh()
