@@ -84,37 +84,36 @@ Friend Module Program
     ''' <summary>Runs action, closes every message box it shows, and returns their texts.</summary>
     Public Function Answer(action As Action) As List(Of String)
         Dim texts As New List(Of String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                    box.Close()
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
+        WhileShown("MessageBoxForm", action,
+            Sub(box)
+                texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                box.Close()
+            End Sub)
         Return texts
     End Function
 
     ''' <summary>Runs action; answers each file dialog it shows with path (Nothing cancels it), as a user types it and clicks its button.</summary>
     Public Sub Choose(path As String, action As Action)
-        Dim timer As New Timer With {.Interval = 50}
         Dim field = Function(o As Object, name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+        WhileShown("DialogForm", action,
+            Sub(box)
+                Dim dialog = box.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                If path Is Nothing Then
+                    CType(field(dialog, "cancelButton"), Button).PerformClick()
+                Else
+                    CType(field(dialog, "fileNameComboBox"), ComboBox).Text = path
+                    CType(field(dialog, "openSaveButton"), Button).PerformClick()
+                End If
+            End Sub)
+    End Sub
+
+    ''' <summary>Runs action; every 50 ms while it runs, hands each open form of the named (Mono) type to answer.</summary>
+    Private Sub WhileShown(typeName As String, action As Action, answer As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "DialogForm").ToList()
-                    Dim dialog = box.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
-                    If path Is Nothing Then
-                        CType(field(dialog, "cancelButton"), Button).PerformClick()
-                    Else
-                        CType(field(dialog, "fileNameComboBox"), ComboBox).Text = path
-                        CType(field(dialog, "openSaveButton"), Button).PerformClick()
-                    End If
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = typeName).ToList()
+                    answer(box)
                 Next
             End Sub
         timer.Start()
@@ -139,8 +138,13 @@ Friend Module Clicks
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
+    ''' <summary>Makes the first row whose cell in column holds value the grid's current row.</summary>
+    Public Sub SelectRow(grid As DataGridView, column As Object, value As String)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) value.Equals(r.Cells(column).Value)).Cells(column)
+    End Sub
+
     Public Sub ClickRow(grid As DataGridView, column As Integer, value As String)
-        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) value.Equals(r.Cells(column).Value)).Cells(0)
+        SelectRow(grid, column, value)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
     End Sub
 End Module
