@@ -57,10 +57,11 @@ Public Class NewSchedule
                 ' 4/3/2010 09:00 gives 3. If the end date is before the start, the value is
                 ' negative.
                 diff = diff3.Days
-                number5 = diff3.Days
+                number5 = Int(diff / 28)
 
                 ' The end value of a For loop is read once on entry, so reusing number5 as both
-                ' counter and bound still gives diff3.Days + 1 passes. A negative span gives none.
+                ' counter and bound still gives one pass per whole 28 days, plus one. A negative
+                ' span gives none.
                 For number5 = 0 To number5
 
                     i.taskid = taskIDbox.Text
@@ -231,7 +232,7 @@ Public Class NewSchedule
                 diff4 = diff5.Days
                 number5 = diff5.Days
 
-                For number5 = 0 To diff4
+                For number5 = 0 To Int(diff4 / 7)
 
                     i.taskid = taskIDbox.Text
 
@@ -296,7 +297,7 @@ Public Class NewSchedule
                 Next
                 MsgBox("New Task Scheduled, Successfully", MsgBoxStyle.Information)
 
-            Case "Every XX Years"
+            Case "Every XX Years", "Yearly"
 
                 Dim diff110 As TimeSpan
                 Dim x69, y69 As DateTime
@@ -312,8 +313,11 @@ Public Class NewSchedule
                 diff11 = y61.Subtract(x61)
 
 
-                diff10 = diff11.Days
-                number5 = Convert.ToInt32(NumericUpDown1.Value)
+                Dim years As Integer = If(status = "Yearly", 1, Convert.ToInt32(NumericUpDown1.Value))
+                ' Whole years in the span: one less where the last anniversary falls after the end.
+                diff10 = y61.Year - x61.Year
+                If x61.AddYears(diff10) > y61 Then diff10 = diff10 - 1
+                number5 = Int(diff10 / years)
 
                 For number5 = 0 To number5
 
@@ -358,7 +362,7 @@ Public Class NewSchedule
 
 
                     i.completedstatus = "uncompleted"
-                    x61 = x61.AddDays(28)
+                    x61 = x61.AddYears(years)
                     Dim rt2 As New Random()
                     Dim randomNumber125 As Integer
                     randomNumber125 = rt2.Next(111, 9999999)
@@ -396,7 +400,7 @@ Public Class NewSchedule
 
 
                 diff6 = diff61.Days
-                number5 = Convert.ToInt32(NumericUpDown1.Value)
+                number5 = Int(diff6 / (7 * Convert.ToInt32(NumericUpDown1.Value)))
 
 
                 For number5 = 0 To number5
@@ -441,7 +445,7 @@ Public Class NewSchedule
 
 
                     i.completedstatus = "uncompleted"
-                    x42 = x42.AddDays(28)
+                    x42 = x42.AddDays(7 * Convert.ToInt32(NumericUpDown1.Value))
                     Dim r4 As New Random()
                     Dim randomNumber126 As Integer
                     randomNumber126 = r4.Next(111, 9999999)
@@ -480,7 +484,7 @@ Public Class NewSchedule
 
 
                 diff7 = diff71.Days
-                number5 = Convert.ToInt32(NumericUpDown1.Value)
+                number5 = Int(diff7 / Convert.ToInt32(NumericUpDown1.Value))
                 For number5 = 0 To number5
 
                     i.taskid = taskIDbox.Text
@@ -521,7 +525,7 @@ Public Class NewSchedule
                     i.Comments = otherinstructionbox.Text
 
                     i.completedstatus = "uncompleted"
-                    x43 = x43.AddDays(28)
+                    x43 = x43.AddDays(Convert.ToInt32(NumericUpDown1.Value))
                     Dim r8 As New Random()
                     Dim randomNumber128 As Integer
                     randomNumber128 = r8.Next(111, 9999999)

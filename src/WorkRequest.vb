@@ -93,7 +93,7 @@ Public Class WorkRequest
             End If
             ' The arguments are positional, so their order must follow the query's parameter
             ' order, not the form layout.
-            Me.WorkRequestTBTableAdapter.UpdateQuery(Me.downtimebox.Text, Me.descriptionbox.Text, Me.requestby.Text, Me.requestdatebox.Text, Me.classificationbox.Text, Me.safetyinstructionbox.Text, Me.equipmentbox.Text, CStr(tyype), Me.detailsbox.Text, Me.commentsbox.Text, Me.Startdatbox.Text, Me.enddatebox.Text, Me.assignedtobox.Text, Me.Endtime.Text, Me.Starttimebox.Text, Me.responsibleManager.Text, Me.completedDate.Text, Me.CompletedBY.Text, Me.TimeHRS.Text, Me.TimeMINS.Text, Me.MeterValuebox.Text, Me.statusbox.Text, Me.refidbox.Text)
+            Me.WorkRequestTBTableAdapter.UpdateQuery(Me.downtimebox.Text, Me.descriptionbox.Text, Me.requestby.Text, Me.requestdatebox.Value.ToLongDateString, Me.classificationbox.Text, Me.safetyinstructionbox.Text, Me.equipmentbox.Text, CStr(tyype), Me.detailsbox.Text, Me.commentsbox.Text, Me.Startdatbox.Value.ToLongDateString, Me.enddatebox.Value.ToLongDateString, Me.assignedtobox.Text, Me.Endtime.Text, Me.Starttimebox.Text, Me.responsibleManager.Text, Me.completedDate.Value.ToLongDateString, Me.CompletedBY.Text, Me.TimeHRS.Text, Me.TimeMINS.Text, Me.MeterValuebox.Text, Me.statusbox.Text, Me.refidbox.Text)
             ' Refill only after the write succeeds, so the grid shows what was stored. An
             ' exception skips both reloads.
             mereload()

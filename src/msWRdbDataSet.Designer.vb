@@ -662,7 +662,7 @@ Public Class msWRdbDataSet
             Me.columntimedownhrs.MaxLength = 2147483647
             Me.columntimdownmins.MaxLength = 2147483647
             Me.columnmetervalue.MaxLength = 2147483647
-            Me.columncurrentstatus.MaxLength = 10
+            Me.columncurrentstatus.MaxLength = 18
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -107,6 +107,9 @@ Public Class MaintenanceTests
         list.DeleteButton.PerformClick()
         Assert.Equal(0, Query(Data, "SELECT taskid FROM schedule WHERE taskid = @p0", task).Rows.Count)
         Assert.False(Shows(list.DataGridView1, "taskid", task))
+        Query(Data, "DELETE FROM schedule")
+        list.formreloadme()
+        Assert.Equal({"Please Make a Selection first"}, Answer(Sub() list.DeleteButton.PerformClick()))
     End Sub
 
     <Fact>
@@ -120,21 +123,22 @@ Public Class MaintenanceTests
     End Sub
 
     <Theory>
-    <InlineData("Daily", 0, "18/3/2010 19/3/2010 20/3/2010 21/3/2010")>
-    <InlineData("Weekly", 0, "24/3/2010 31/3/2010 7/4/2010 14/4/2010")>
-    <InlineData("Monthly", 0, "14/4/2010 12/5/2010 9/6/2010 7/7/2010")>
-    <InlineData("Every XX Days", 2, "14/4/2010 12/5/2010 9/6/2010")>
-    <InlineData("Every XX Weeks", 1, "14/4/2010 12/5/2010")>
-    <InlineData("Every XX Years", 0, "14/4/2010")>
-    Public Sub EachFrequencySavesItsRowsAndNextRuns(frequency As String, interval As Integer, nextruns As String)
+    <InlineData("Daily", 0, "17/3/2010", "20/3/2010", "18/3/2010 19/3/2010 20/3/2010 21/3/2010")>
+    <InlineData("Weekly", 0, "8/12/2026", "22/12/2026", "15/12/2026 22/12/2026 29/12/2026")>
+    <InlineData("Monthly", 0, "17/11/2026", "17/12/2026", "15/12/2026 12/1/2027")>
+    <InlineData("Yearly", 0, "15/12/2025", "15/12/2028", "15/12/2026 15/12/2027 15/12/2028 15/12/2029")>
+    <InlineData("Every XX Days", 3, "17/11/2026", "26/11/2026", "20/11/2026 23/11/2026 26/11/2026 29/11/2026")>
+    <InlineData("Every XX Weeks", 2, "1/12/2026", "29/12/2026", "15/12/2026 29/12/2026 12/1/2027")>
+    <InlineData("Every XX Years", 2, "15/12/2025", "14/12/2029", "15/12/2027 15/12/2029")>
+    Public Sub EachFrequencySavesItsRowsAndNextRuns(frequency As String, interval As Integer, start As String, ends As String, nextruns As String)
         Dim form = Forms.NewSchedule
         form.Show()
         Dim kind = Guid.NewGuid().ToString("N")
         form.tasktypebox.Text = kind
         form.frequencybox.SelectedItem = frequency
         form.NumericUpDown1.Value = interval
-        form.schedulestartdate.Value = New Date(2010, 3, 17)
-        form.reccurenceendbox.Value = New Date(2010, 3, 20)
+        form.schedulestartdate.Value = Date.ParseExact(start, "d/M/yyyy", Nothing)
+        form.reccurenceendbox.Value = Date.ParseExact(ends, "d/M/yyyy", Nothing)
         Dim id = form.taskIDbox.Text
         Assert.Equal({"New Task Scheduled, Successfully"}, Answer(Sub() form.Button1.PerformClick()))
         Dim saved = Query(Data, "SELECT taskid, nextrun, recurrencefreq, completedstatus FROM schedule WHERE tasktype = @p0", kind).Rows.Cast(Of DataRow)().ToList()

@@ -13,7 +13,7 @@ Public Class WorkRequestTests
     End Function
 
     ' Walks the wizard from WorkRequest's "New Work Order" link: fills step one, Next, fills step two, saves.
-    Private Shared Function Request(refid As String, worktype As Integer) As List(Of String)
+    Private Shared Function Request(refid As String, worktype As Integer, Optional status As String = "On Hold") As List(Of String)
         ClickLink(Screen().LinkLabel1)
         Dim one = Forms.NewWorkRequest
         one.refidbox.Text = refid
@@ -42,19 +42,16 @@ Public Class WorkRequestTests
         two.TimeHRS.Text = "3"
         two.TimeMINS.Text = "30"
         two.MeterValuebox.Text = "1200"
-        two.statusbox.Text = "On Hold"
+        two.statusbox.Text = status
         Return Answer(Sub() two.Button1.PerformClick())
     End Function
 
-    ' Reopens WorkRequest (its list is loaded as it opens), clicks the row of refid and looks through the tabs it filled.
+    ' Reopens WorkRequest (its list is loaded as it opens) and clicks the row of refid; only the list's tab is ever shown.
     Private Shared Function Click(refid As String) As WorkRequest
         Screen().Button1.PerformClick()
         Dim form = Screen()
         Dim grid = form.DataGridView1
         ClickRow(grid, 0, refid)
-        For Each page As TabPage In form.TabControl1.TabPages
-            form.TabControl1.SelectedTab = page
-        Next
         Return form
     End Function
 
@@ -67,6 +64,9 @@ Public Class WorkRequestTests
                      {"estime", "description", "requestby", "classification", "safetyinstructions", "equipment", "worktype", "worktodo", "comments"}.Select(Function(c) CStr(row(c))))
         Assert.Equal({"8:00 AM", "5:00 PM", "Bob Ray", "Cy Dee", "Dan Ek", "3", "30", "1200", "On Hold"},
                      {"starttime", "endtime", "assignedto", "responsiblemanager", "completedby", "timedownhrs", "timdownmins", "metervalue", "currentstatus"}.Select(Function(c) CStr(row(c))))
+        Dim longest = Guid.NewGuid().ToString()
+        Assert.Equal({"Work Successfully Requested"}, Request(longest, 1, "Work Order Request"))
+        Assert.Equal("Work Order Request", CStr(Stored(longest).Rows(0)("currentstatus")))
     End Sub
 
     <Fact>
