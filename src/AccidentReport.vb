@@ -59,6 +59,7 @@ Partial Public Class AccidentReport
         ' picker's Format setting.
         newaccident.dateofincident = iccidentdatebox.Text
         newaccident.timeofincident = iccidenttimebox.Text
+        newaccident.incidentdescription = incidentdescription.Text
         newaccident.nameofwitness = witnessnamebox.Text
         newaccident.natureofinjuries = injuredpartbox.Text
         newaccident.costofdamage = damagecostbox.Text

@@ -92,6 +92,7 @@ Public Class PhoneBook
             Me.PhoneBookTableAdapter.Update(Me.MsPBdbDataSet.PhoneBook)
             ' The home screen reloads only after the delete succeeds.
             Home.formreloadme()
+            Me.mereload()
         Catch ex As Exception
             MsgBox("Please Make a Selection first")
         End Try

@@ -67,9 +67,7 @@ Partial Public Class msHRDataSet
             MyBase.Columns.Add(Me.columndocumentinfo)
             Me.columnfilename = New Global.System.Data.DataColumn("filename", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfilename)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnrefid}, true))
             Me.columnrefid.AllowDBNull = false
-            Me.columnrefid.Unique = true
             Me.columnrefid.MaxLength = 50
             Me.columndocumentinfo.MaxLength = 4000
             Me.columnfilename.MaxLength = 1000

@@ -63,6 +63,7 @@ Public Class workpermit
             ' The ID comes from the grid's current row, not from permitidbox. With no current row,
             ' the exception is shown by the Catch below.
             Me.HotpermitTableAdapter.DeleteQuery(Me.DataGridView1.CurrentRow.Cells(0).Value.ToString)
+            Me.mereload()
             MsgBox("Delete Successfull")
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -3,25 +3,28 @@ Public Class NotesTests
     Implements IDisposable
 
     Private ReadOnly file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".rtf")
+    Private ReadOnly other As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".rtf")
 
-    Public Sub New()
-        Query("msContactConnectionString", "DELETE FROM documentinfo WHERE refid = @p0", "nothing")
-    End Sub
+    Private Shared Function Rows(saved As String) As Integer
+        Return Query("msContactConnectionString", "SELECT * FROM documentinfo WHERE refid = @p0 AND documentinfo = @p1", "nothing", saved).Rows.Count
+    End Function
 
     <Fact>
-    Public Sub SavingANoteWritesItAsRtfCopiesItAndAddsItsDocumentRow()
+    Public Sub SavingNotesWritesThemAsRtfCopiesThemAndAddsADocumentRowEach()
         Dim form = Forms.notes
         form.Show()
-        form.RichTextBox1.Text = "check the boiler valves"
-        Dim before = Directory.GetFiles(Directory.GetCurrentDirectory(), "*.doc")
-        Choose(file, Sub() form.SaveToolStripButton.PerformClick())
-        Dim text = IO.File.ReadAllText(file)
-        Assert.StartsWith("{\rtf", text)
-        Assert.Contains("check the boiler valves", text)
-        Dim copy = Directory.GetFiles(Directory.GetCurrentDirectory(), "*.doc").Except(before).Single()
-        Assert.Equal(text, IO.File.ReadAllText(copy))
-        IO.File.Delete(copy)
-        Assert.Equal(file, Query("msContactConnectionString", "SELECT documentinfo FROM documentinfo WHERE refid = @p0", "nothing").Rows(0)(0))
+        For Each saved In {file, other}
+            form.RichTextBox1.Text = "check the boiler valves"
+            Dim before = Directory.GetFiles(Directory.GetCurrentDirectory(), "*.doc")
+            Choose(saved, Sub() form.SaveToolStripButton.PerformClick())
+            Dim text = IO.File.ReadAllText(saved)
+            Assert.StartsWith("{\rtf", text)
+            Assert.Contains("check the boiler valves", text)
+            Dim copy = Directory.GetFiles(Directory.GetCurrentDirectory(), "*.doc").Except(before).Single()
+            Assert.Equal(text, IO.File.ReadAllText(copy))
+            IO.File.Delete(copy)
+            Assert.Equal(1, Rows(saved))
+        Next
     End Sub
 
     <Fact>
@@ -31,7 +34,7 @@ Public Class NotesTests
         form.RichTextBox1.Text = "draft"
         Choose(Nothing, Sub() form.SaveToolStripButton.PerformClick())
         Assert.False(IO.File.Exists(file))
-        Assert.Equal(0, Query("msContactConnectionString", "SELECT * FROM documentinfo WHERE refid = @p0", "nothing").Rows.Count)
+        Assert.Equal(0, Rows(file))
     End Sub
 
     <Fact>
@@ -47,5 +50,6 @@ Public Class NotesTests
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
         IO.File.Delete(file)
+        IO.File.Delete(other)
     End Sub
 End Class

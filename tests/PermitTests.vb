@@ -61,10 +61,14 @@ Public Class PermitTests
     <Fact>
     Public Sub DeleteRemovesTheSelectedPermit()
         Dim id = Seed()
+        Dim kept = Seed()
         Dim permits = OpenPermits()
         ClickRow(permits.DataGridView1, 0, id)
         Assert.Equal({"Delete Successfull"}, Answer(Sub() permits.Button2.PerformClick()))
         Assert.Equal(0, Stored(id).Rows.Count)
+        Dim listed = permits.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value))
+        Assert.DoesNotContain(id, listed)
+        Assert.Contains(kept, listed)
     End Sub
 
     <Fact>

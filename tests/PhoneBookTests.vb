@@ -49,10 +49,14 @@ Public Class PhoneBookTests
     <Fact>
     Public Sub DeleteRemovesTheSelectedEntry()
         Dim id = Seed("Delete Co")
+        Dim kept = Seed("Keep Co")
         Dim book = OpenPhoneBook()
         ClickRow(book.DataGridView1, 0, id)
         Assert.Empty(Answer(Sub() book.Button3.PerformClick()))
         Assert.Equal(0, Query("msPBdbConnectionString", "SELECT refid FROM PhoneBook WHERE refid = @p0", id).Rows.Count)
+        Dim listed = book.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value))
+        Assert.DoesNotContain(id, listed)
+        Assert.Contains(kept, listed)
     End Sub
 
     <Fact>

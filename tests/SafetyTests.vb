@@ -10,11 +10,12 @@ Public Class SafetyTests
         form.refidbox.Text = refid
         form.namebox.Text = "Ann Lee"
         form.agebox.Text = "41"
+        form.incidentdescription.Text = "Slipped on oil"
         form.TabControl1.SelectedTab = form.TabPage6
         Assert.Equal({"Accident Succefully Reported"}, Answer(Sub() form.Button1.PerformClick()))
         Dim row = Query("msDataConnectionString", "SELECT * FROM safetymanagement WHERE refid = @p0", refid).Rows.Cast(Of DataRow)().Single()
-        Assert.Equal({"Ann Lee", "41", "First Aid", "Personal", "Returned"},
-                     {row("name"), row("age"), row("accidenttype"), row("damagenature"), row("workstatus")})
+        Assert.Equal({"Ann Lee", "41", "First Aid", "Personal", "Returned", "Slipped on oil"},
+                     {row("name"), row("age"), row("accidenttype"), row("damagenature"), row("workstatus"), row("incidentdescription")})
     End Sub
 
     <Fact>

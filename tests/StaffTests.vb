@@ -51,17 +51,19 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub AttachingADocumentCopiesItIntoDataDocumentsAndRecordsIt()
-        Dim doc = TempFile(".doc")
-        File.WriteAllText(doc, "contract")
+    Public Sub AttachingDocumentsCopiesThemIntoDataDocumentsAndRecordsEach()
         Dim add = Forms.addContact
         add.Show()
-        Dim shown = Answer(Sub() Choose(doc, Sub() ClickLink(add.LinkLabel1)))
-
-        Dim copy = Assert.Single(shown)
-        Assert.StartsWith(Path.GetDirectoryName(Application.ExecutablePath) & "\Data\Documents\" & add.idbox.Text & "-", copy)
-        Assert.Equal("contract", File.ReadAllText(copy.Replace("\", "/")))
-        Assert.Equal(copy, Query(HR, "SELECT filename FROM documentinfo WHERE refid = @p0", add.idbox.Text).Rows(0)(0))
+        Dim copies As New List(Of String)
+        For Each content In {"contract", "licence"}
+            Dim doc = TempFile(".doc")
+            File.WriteAllText(doc, content)
+            Dim copy = Assert.Single(Answer(Sub() Choose(doc, Sub() ClickLink(add.LinkLabel1))))
+            Assert.StartsWith(Path.GetDirectoryName(Application.ExecutablePath) & "\Data\Documents\" & add.idbox.Text & "-", copy)
+            Assert.Equal(content, File.ReadAllText(copy.Replace("\", "/")))
+            copies.Add(copy)
+        Next
+        Assert.Equal(copies, Query(HR, "SELECT filename FROM documentinfo WHERE refid = @p0", add.idbox.Text).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
     End Sub
 
     <Fact>

@@ -8,7 +8,7 @@ CREATE TABLE [contact] (
     [emergencyrel] nvarchar(4000) NULL, [emergencyphone] nvarchar(4000) NULL, [picture] image NULL
 );
 CREATE TABLE [documentinfo] (
-    [refid] nvarchar(50) NOT NULL PRIMARY KEY, [documentinfo] nvarchar(4000) NULL,
+    [refid] nvarchar(50) NOT NULL, [documentinfo] nvarchar(4000) NULL,
     [filename] nvarchar(4000) NULL
 );
 CREATE TABLE [healthRecord] (
