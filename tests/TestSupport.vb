@@ -94,27 +94,49 @@ Friend Module Program
 
     ''' <summary>Runs action; answers each file dialog it shows with path (Nothing cancels it), as a user types it and clicks its button.</summary>
     Public Sub Choose(path As String, action As Action)
-        Dim field = Function(o As Object, name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+        Dim field = Function(o As Object, type As Type, name As String) type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
         WhileShown("DialogForm", action,
             Sub(box)
-                Dim dialog = box.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
-                If path Is Nothing Then
-                    CType(field(dialog, "cancelButton"), Button).PerformClick()
-                Else
-                    CType(field(dialog, "fileNameComboBox"), ComboBox).Text = path
-                    CType(field(dialog, "openSaveButton"), Button).PerformClick()
-                End If
+                Dim dialog = field(box, box.GetType(), "owner")
+                Dim view = field(dialog, GetType(FileDialog), "mwfFileView")
+                ' Mono fills the list in the background, then starts a thread that draws the images' thumbnails and holds
+                ' its lock while it waits for this thread; closing the dialog takes the same lock. So answer once the
+                ' list is filled, and only while holding that lock.
+                Dim thumbnails = field(view, view.GetType(), "thumbCreator")
+                If thumbnails Is Nothing Then Return
+                Dim lock = field(thumbnails, thumbnails.GetType(), "lockobject")
+                If Not Threading.Monitor.TryEnter(lock) Then Return
+                Try
+                    If path Is Nothing Then
+                        CType(field(dialog, GetType(FileDialog), "cancelButton"), Button).PerformClick()
+                    Else
+                        CType(field(dialog, GetType(FileDialog), "fileNameComboBox"), ComboBox).Text = path
+                        CType(field(dialog, GetType(FileDialog), "openSaveButton"), Button).PerformClick()
+                    End If
+                Finally
+                    Threading.Monitor.Exit(lock)
+                End Try
             End Sub)
     End Sub
 
-    ''' <summary>Runs action; every 50 ms while it runs, hands each open form of the named (Mono) type to answer.</summary>
+    ''' <summary>
+    ''' Runs action; every 50 ms while it runs, hands each open form of the named (Mono) type to answer. A form still
+    ''' open after 10 s of this is closed and the test fails.
+    ''' </summary>
     Private Sub WhileShown(typeName As String, action As Action, answer As Action(Of Form))
+        Dim ticks = 0
+        Dim busy = False
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
+                ' An answer may open a modal loop (a message box) in which this timer ticks again.
+                If busy Then Return
+                busy = True
                 For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = typeName).ToList()
-                    answer(box)
+                    ticks += 1
+                    If ticks >= 200 Then box.Close() Else answer(box)
                 Next
+                busy = False
             End Sub
         timer.Start()
         Try
@@ -122,6 +144,7 @@ Friend Module Program
         Finally
             timer.Dispose()
         End Try
+        If ticks >= 200 Then Throw New TimeoutException(typeName & " could not be answered within 10 s")
     End Sub
 
     ''' <summary>Closes every form the program has open, so the next test starts from fresh instances.</summary>
