@@ -29,7 +29,7 @@ Public Class EquipmentTests
         eq.metertypebox.Text = "km"
         eq.Button1.PerformClick()
         Assert.Equal({"compressor", "", "km"}, Stored(id).Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
-        Assert.Contains(eq.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = id)
+        Assert.True(Shows(eq.DataGridView1, 0, id))
     End Sub
 
     <Fact>
@@ -50,7 +50,7 @@ Public Class EquipmentTests
         Dim eq = OpenAndSelect(id)
         Assert.Empty(Answer(Sub() eq.Button3.PerformClick()))
         Assert.Equal(0, Stored(id).Rows.Count)
-        Assert.DoesNotContain(eq.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = id)
+        Assert.False(Shows(eq.DataGridView1, 0, id))
     End Sub
 
     <Fact>

@@ -21,10 +21,6 @@ Public Class MaintenanceTests
         Return grid.Rows.Cast(Of DataGridViewRow)()
     End Function
 
-    Private Shared Function Shows(grid As DataGridView, column As Object, value As String) As Boolean
-        Return Rows(grid).Any(Function(r) value.Equals(r.Cells(column).Value))
-    End Function
-
     <Fact>
     Public Sub ATaskScheduledForTodayShowsInTheListAndOnHome()
         Dim list = OpenList()

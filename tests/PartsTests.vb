@@ -2,10 +2,6 @@
 Public Class PartsTests
     Implements IDisposable
 
-    Private Shared Function Listed(grid As DataGridView, id As String) As Boolean
-        Return grid.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells(0).Value) = id)
-    End Function
-
     Private Shared Function OpenAddNewPart(id As String, qty As String) As AddNewPart
         Forms.PartsandInventory.Show()
         Forms.PartsandInventory.Button1.PerformClick()
@@ -24,7 +20,7 @@ Public Class PartsTests
         add.unitpricebox.Text = "2.50"
         add.SubmitButton.PerformClick()
         Assert.True(add.IsDisposed)
-        Assert.True(Listed(Forms.PartsandInventory.DataGridView1, id))
+        Assert.True(Shows(Forms.PartsandInventory.DataGridView1, 0, id))
         Dim row = Query("partsConnectionString", "SELECT descriptions, manufacturer, qtyinstock, unitprice FROM parts WHERE refid = @p0", id).Rows.Cast(Of DataRow)().Single()
         Assert.Equal({"bearing " & id, "Acme " & id, "7", "2.50"}, row.ItemArray.Select(Function(v) v.ToString()).ToArray())
     End Sub
@@ -37,7 +33,7 @@ Public Class PartsTests
         Forms.PartsandInventory.Button2.PerformClick()
         Dim viewer = Forms.Inventory_viewer
         Assert.True(viewer.Visible)
-        Assert.True(Listed(viewer.ReportViewer1.Grids.Single(), id))
+        Assert.True(Shows(viewer.ReportViewer1.Grids.Single(), 0, id))
     End Sub
 
     <Fact>
@@ -47,7 +43,7 @@ Public Class PartsTests
         Assert.Empty(Answer(Sub() add.SubmitButton.PerformClick()))
         Assert.True(add.Visible)
         Assert.Equal(0, Query("partsConnectionString", "SELECT refid FROM parts WHERE refid = @p0", id).Rows.Count)
-        Assert.False(Listed(Forms.PartsandInventory.DataGridView1, id))
+        Assert.False(Shows(Forms.PartsandInventory.DataGridView1, 0, id))
     End Sub
 
     <Fact>

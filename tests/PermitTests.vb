@@ -40,7 +40,7 @@ Public Class PermitTests
         hot.Button1.PerformClick()
         Dim row = Stored(id).Rows.Cast(Of DataRow).Single()
         Assert.Equal({Day(#5/1/2024#), "B2", "cut beam", "Cy", "Welder", "Di"}, {row!date, row!building, row!worktobeperformed, row!signed1, row!title1, row!signed2})
-        Assert.Contains(permits.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Function(r) id.Equals(r.Cells(0).Value))
+        Assert.True(Shows(permits.DataGridView1, 0, id))
         Assert.False(hot.Visible)
     End Sub
 
@@ -66,9 +66,8 @@ Public Class PermitTests
         ClickRow(permits.DataGridView1, 0, id)
         Assert.Equal({"Delete Successfull"}, Answer(Sub() permits.Button2.PerformClick()))
         Assert.Equal(0, Stored(id).Rows.Count)
-        Dim listed = permits.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value))
-        Assert.DoesNotContain(id, listed)
-        Assert.Contains(kept, listed)
+        Assert.False(Shows(permits.DataGridView1, 0, id))
+        Assert.True(Shows(permits.DataGridView1, 0, kept))
     End Sub
 
     <Fact>

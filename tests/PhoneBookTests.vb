@@ -27,7 +27,7 @@ Public Class PhoneBookTests
         add.Button1.PerformClick()
         Dim row = Query("msPBdbConnectionString", "SELECT company, firstname, altadd FROM PhoneBook WHERE refid = @p0", id).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"Acme", "Ada", "2 Side St"}, row.ItemArray.Cast(Of String))
-        Assert.Contains(book.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Function(r) id.Equals(r.Cells(0).Value))
+        Assert.True(Shows(book.DataGridView1, 0, id))
         Assert.False(add.Visible)
     End Sub
 
@@ -54,9 +54,8 @@ Public Class PhoneBookTests
         ClickRow(book.DataGridView1, 0, id)
         Assert.Empty(Answer(Sub() book.Button3.PerformClick()))
         Assert.Equal(0, Query("msPBdbConnectionString", "SELECT refid FROM PhoneBook WHERE refid = @p0", id).Rows.Count)
-        Dim listed = book.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value))
-        Assert.DoesNotContain(id, listed)
-        Assert.Contains(kept, listed)
+        Assert.False(Shows(book.DataGridView1, 0, id))
+        Assert.True(Shows(book.DataGridView1, 0, kept))
     End Sub
 
     <Fact>

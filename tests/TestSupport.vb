@@ -155,7 +155,7 @@ Friend Module Program
     End Sub
 End Module
 
-''' <summary>A user's clicks on a link or on a grid row, which have no PerformClick.</summary>
+''' <summary>A user's clicks on a link or on a grid row, which have no PerformClick, and what a grid lists.</summary>
 Friend Module Clicks
     Public Sub ClickLink(link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
@@ -170,4 +170,9 @@ Friend Module Clicks
         SelectRow(grid, column, value)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
     End Sub
+
+    ''' <summary>Whether some row's cell in column holds value.</summary>
+    Public Function Shows(grid As DataGridView, column As Object, value As String) As Boolean
+        Return grid.Rows.Cast(Of DataGridViewRow)().Any(Function(r) value.Equals(r.Cells(column).Value))
+    End Function
 End Module

@@ -128,7 +128,7 @@ Public Class WorkRequestTests
         Request(refid, 1)
         ClickLink(Screen().LinkLabel2)
         Dim grid = Forms.Work_Report_Viewer.ReportViewer1.Grids(0)
-        Assert.Contains(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("refid").Value) = refid)
+        Assert.True(Shows(grid, "refid", refid))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
