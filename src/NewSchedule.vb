@@ -400,7 +400,8 @@ Public Class NewSchedule
 
 
                 diff6 = diff61.Days
-                number5 = Int(diff6 / (7 * Convert.ToInt32(NumericUpDown1.Value)))
+                Dim weeks As Integer = Convert.ToInt32(NumericUpDown1.Value)
+                number5 = Int(diff6 / (7 * weeks))
 
 
                 For number5 = 0 To number5
@@ -445,7 +446,7 @@ Public Class NewSchedule
 
 
                     i.completedstatus = "uncompleted"
-                    x42 = x42.AddDays(7 * Convert.ToInt32(NumericUpDown1.Value))
+                    x42 = x42.AddDays(7 * weeks)
                     Dim r4 As New Random()
                     Dim randomNumber126 As Integer
                     randomNumber126 = r4.Next(111, 9999999)
@@ -484,7 +485,8 @@ Public Class NewSchedule
 
 
                 diff7 = diff71.Days
-                number5 = Int(diff7 / Convert.ToInt32(NumericUpDown1.Value))
+                Dim days As Integer = Convert.ToInt32(NumericUpDown1.Value)
+                number5 = Int(diff7 / days)
                 For number5 = 0 To number5
 
                     i.taskid = taskIDbox.Text
@@ -525,7 +527,7 @@ Public Class NewSchedule
                     i.Comments = otherinstructionbox.Text
 
                     i.completedstatus = "uncompleted"
-                    x43 = x43.AddDays(Convert.ToInt32(NumericUpDown1.Value))
+                    x43 = x43.AddDays(days)
                     Dim r8 As New Random()
                     Dim randomNumber128 As Integer
                     randomNumber128 = r8.Next(111, 9999999)
