@@ -82,10 +82,18 @@ Partial Public Class AccidentReport
 
 
         ' Adding marks the row as Added, which is what makes the adapter send it as an insert.
-        MsDataDataSet.safetymanagement.AddsafetymanagementRow(newaccident)
         ' Update sends every pending change in the table, not only this row. If it throws, the row
-        ' stays in the table as Added and the message below is not shown.
-        SafetymanagementTableAdapter.Update(MsDataDataSet.safetymanagement)
+        ' is taken back out of the table and the error is shown instead.
+        Try
+            MsDataDataSet.safetymanagement.AddsafetymanagementRow(newaccident)
+            SafetymanagementTableAdapter.Update(MsDataDataSet.safetymanagement)
+        Catch ex As Exception
+            If newaccident.RowState = System.Data.DataRowState.Added Then
+                MsDataDataSet.safetymanagement.RemovesafetymanagementRow(newaccident)
+            End If
+            MsgBox(ex.Message)
+            Return
+        End Try
         MsgBox("Accident Succefully Reported")
     End Sub
 
