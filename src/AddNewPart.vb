@@ -42,6 +42,9 @@ Public Class AddNewPart
             Home.formreloadme()
             Me.Close()
         Catch ex As Exception
+            ' Drop the unsaved row so a later submit does not send it again.
+            Me.PartsDataSet.parts.RejectChanges()
+            MessageBox.Show("The part could not be saved: " & ex.Message, "Add New Part", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

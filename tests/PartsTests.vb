@@ -40,7 +40,7 @@ Public Class PartsTests
     Public Sub NonNumericQuantitySavesNothingAndKeepsTheFormOpen()
         Dim id = Guid.NewGuid().ToString("N")
         Dim add = OpenAddNewPart(id, "many")
-        Assert.Empty(Answer(Sub() add.SubmitButton.PerformClick()))
+        Assert.StartsWith("The part could not be saved: ", Answer(Sub() add.SubmitButton.PerformClick()).Single())
         Assert.True(add.Visible)
         Assert.Equal(0, Query("partsConnectionString", "SELECT refid FROM parts WHERE refid = @p0", id).Rows.Count)
         Assert.False(Shows(Forms.PartsandInventory.DataGridView1, 0, id))
