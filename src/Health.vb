@@ -8,8 +8,9 @@ Public Class Health
     Public names As String
     Private Sub ComboBox1_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles personalhealthstatus.SelectedValueChanged
         If personalhealthstatus.Text = "No" Then
-            ' Disabling keeps any text already typed, and Save still stores it even when "No" is
-            ' chosen.
+            ' Disabling alone would keep any text already typed, so the box is cleared as well and
+            ' Save stores no details when "No" is chosen.
+            personalhealthissues.Clear()
             personalhealthissues.Enabled = False
         Else
             personalhealthissues.Enabled = True
@@ -40,9 +41,14 @@ Public Class Health
         nrow.name = names
 
         MsHRDataSet.healthRecord.AddhealthRecordRow(nrow)
-        ' If Update throws, Close is skipped and the added row stays in the dataset, so another
-        ' Save sends it again along with a new row.
-        HealthRecordTableAdapter.Update(MsHRDataSet.healthRecord)
+        ' If Update throws, Close is skipped and the added row is taken back out of the dataset,
+        ' so another Save sends only the new row.
+        Try
+            HealthRecordTableAdapter.Update(MsHRDataSet.healthRecord)
+        Catch
+            nrow.RejectChanges()
+            Throw
+        End Try
         Close()
 
 

@@ -83,6 +83,18 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Public Sub AHealthRecordSavedAsNoStoresNoHealthIssues()
+        Dim id = NewId()
+        StaffList(id, "Ann Well").HealthButton.PerformClick()
+        Dim health = Forms.Health
+        health.personalhealthstatus.SelectedItem = "Yes"
+        health.personalhealthissues.Text = "asthma"
+        health.personalhealthstatus.SelectedItem = "No"
+        health.Button1.PerformClick()
+        Assert.Equal({"No", ""}, Query(HR, "SELECT healthstatus, disease1details FROM healthRecord WHERE refid = @p0", id).Rows(0).ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub SavingAQualificationWithACertificateStoresBothAndRefreshesTheList()
         Dim cert = TempFile(".jpg")
         Using bmp As New Bitmap(8, 8)
