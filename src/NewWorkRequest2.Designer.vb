@@ -161,7 +161,7 @@ Partial Class NewWorkRequest2
         '
         'responsibleManager
         '
-        Me.responsibleManager.DataSource = Me.ContactBindingSource
+        Me.responsibleManager.DataSource = New System.Windows.Forms.BindingSource(Me.MsHRDataSet, "contact")
         Me.responsibleManager.DisplayMember = "name"
         Me.responsibleManager.FormattingEnabled = True
         Me.responsibleManager.Location = New System.Drawing.Point(354, 109)
@@ -281,7 +281,7 @@ Partial Class NewWorkRequest2
         '
         'CompletedBY
         '
-        Me.CompletedBY.DataSource = Me.ContactBindingSource
+        Me.CompletedBY.DataSource = New System.Windows.Forms.BindingSource(Me.MsHRDataSet, "contact")
         Me.CompletedBY.DisplayMember = "name"
         Me.CompletedBY.FormattingEnabled = True
         Me.CompletedBY.Location = New System.Drawing.Point(339, 27)

@@ -92,6 +92,15 @@ Friend Module Program
         Return texts
     End Function
 
+    ''' <summary>Puts three new people in the staff list (contact), each named by their ID, and returns their names.</summary>
+    Public Function NewStaff() As String()
+        Dim people = Enumerable.Range(1, 3).Select(Function(n) "Staff " & Guid.NewGuid().ToString("N")).ToArray()
+        For Each person In people
+            Query("msContactConnectionString", "INSERT INTO contact (refid, name) VALUES (@p0, @p0)", person)
+        Next
+        Return people
+    End Function
+
     ''' <summary>Runs action; answers each file dialog it shows with path (Nothing cancels it), as a user types it and clicks its button.</summary>
     Public Sub Choose(path As String, action As Action)
         Dim field = Function(o As Object, type As Type, name As String) type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)

@@ -13,7 +13,8 @@ Public Class WorkRequestTests
     End Function
 
     ' Walks the wizard from WorkRequest's "New Work Order" link: fills step one, Next, fills step two, saves.
-    Private Shared Function Request(refid As String, worktype As Integer, Optional status As String = "On Hold") As List(Of String)
+    ' people, where given, are picked from the staff lists for assigned to, responsible manager and completed by.
+    Private Shared Function Request(refid As String, worktype As Integer, Optional status As String = "On Hold", Optional people As String() = Nothing) As List(Of String)
         ClickLink(Screen().LinkLabel1)
         Dim one = Forms.NewWorkRequest
         one.refidbox.Text = refid
@@ -39,6 +40,12 @@ Public Class WorkRequestTests
         two.assignedtobox.Text = "Bob Ray"
         two.responsibleManager.Text = "Cy Dee"
         two.CompletedBY.Text = "Dan Ek"
+        If people IsNot Nothing Then
+            Dim pickers = {two.assignedtobox, two.responsibleManager, two.CompletedBY}
+            For i = 0 To 2
+                pickers(i).SelectedIndex = pickers(i).FindStringExact(people(i))
+            Next
+        End If
         two.TimeHRS.Text = "3"
         two.TimeMINS.Text = "30"
         two.MeterValuebox.Text = "1200"
@@ -67,6 +74,15 @@ Public Class WorkRequestTests
         Dim longest = Guid.NewGuid().ToString()
         Assert.Equal({"Work Successfully Requested"}, Request(longest, 1, "Work Order Request"))
         Assert.Equal("Work Order Request", CStr(Stored(longest).Rows(0)("currentstatus")))
+    End Sub
+
+    <Fact>
+    Public Sub TheWizardRecordsThreeDifferentPeoplePickedFromTheStaffLists()
+        Dim people = NewStaff()
+        Dim refid = Guid.NewGuid().ToString()
+        Request(refid, 1, people:=people)
+        Dim row = Stored(refid).Rows(0)
+        Assert.Equal(people, {"assignedto", "responsiblemanager", "completedby"}.Select(Function(c) CStr(row(c))))
     End Sub
 
     <Fact>
