@@ -93,7 +93,9 @@ Public Class NewWorkRequest2
             ' Shown only when Update returns without an exception.
             MsgBox("Work Successfully Requested")
             'error if invalid data, or missing data is entered ( to many values,number in names etc)
-        Catch ex As Exception : MsgBox("ERROR! Please Enter all required detail")
+        Catch ex As Exception
+            Me.MsWRdbDataSet.WorkRequestTB.RejectChanges()
+            MsgBox("ERROR! Please Enter all required detail" & vbCrLf & ex.Message)
         End Try
     End Sub
 

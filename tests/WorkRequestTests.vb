@@ -114,7 +114,7 @@ Public Class WorkRequestTests
     <Fact>
     Public Sub ARequestWithNoWorkTypeSavesNothing()
         Dim refid = Guid.NewGuid().ToString()
-        Assert.Equal({"ERROR! Please Enter all required detail"}, Request(refid, 0))
+        Assert.StartsWith("ERROR! Please Enter all required detail" & vbCrLf, Request(refid, 0).Single())
         Assert.Equal(0, Stored(refid).Rows.Count)
     End Sub
 
