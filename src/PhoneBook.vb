@@ -16,6 +16,7 @@ Public Class PhoneBook
         ' Cell indexes follow the column order in the designer: 0 is refid, fed from contactidbox,
         ' through 16, altadd. Reordering those columns breaks this method and the click handler
         ' below.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         DataGridView1.CurrentRow.Cells(0).Value = contactidbox.Text
         DataGridView1.CurrentRow.Cells(1).Value = acctbox.Text
         DataGridView1.CurrentRow.Cells(2).Value = companybox.Text
@@ -87,14 +88,18 @@ Public Class PhoneBook
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
-            ' Any exception, including having no current row, ends in the selection message below.
+            ' Having no selected row ends in the selection message below; other errors show their own message.
             PhoneBookTableAdapter.DeleteQuery(DataGridView1.CurrentRow.Cells(0).Value.ToString)
             Me.PhoneBookTableAdapter.Update(Me.MsPBdbDataSet.PhoneBook)
             ' The home screen reloads only after the delete succeeds.
             Home.formreloadme()
             Me.mereload()
         Catch ex As Exception
-            MsgBox("Please Make a Selection first")
+            If DataGridView1.CurrentRow Is Nothing OrElse DataGridView1.CurrentRow.IsNewRow Then
+                MsgBox("Please Make a Selection first")
+            Else
+                MsgBox(ex.Message)
+            End If
         End Try
     End Sub
 
