@@ -64,7 +64,7 @@ Public Class addContact
             Dim ms As New System.IO.MemoryStream
             ' Always stored as JPEG; if no photo was chosen, the default silhouette is saved.
             photobox.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-            Dim bytes As Byte() = ms.GetBuffer
+            Dim bytes As Byte() = ms.ToArray
             passprtimage = bytes
             row.picture = passprtimage
             'End of Conversion of Picture to Byte array
@@ -97,14 +97,12 @@ Public Class addContact
     Private Sub DocumentDialog_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DocumentDialog.FileOk
         documentsourcepath = DocumentDialog.FileName()
         Dim doc As msHRDataSet.documentinfoRow
-        Dim rd As New Random
-        ' Only 1 to 199, so copied files are named like "<staff ID>-57.doc".
-        Dim docrand As String = rd.Next(1, 200)
+        ' A new GUID gives each copy its own name, like "<staff ID>-<guid>.doc", so no earlier file is replaced.
+        Dim docrand As String = Guid.NewGuid().ToString("N")
         documentdestinationpath = Directory.GetCurrentDirectory().ToString + docrand + ".doc"
         curdir = Directory.GetParent(Application.ExecutablePath.ToString).ToString + "\Data\Documents\" + idbox.Text + "-" + docrand + ".doc"
         MsgBox(curdir)
-        ' The Data\Documents folder beside the executable must exist. An existing file with the
-        ' same name is overwritten.
+        ' The Data\Documents folder beside the executable must exist.
         File.Copy(documentsourcepath, curdir, True)
         doc = MsHRDataSet.documentinfo.NewRow
         doc.refid = idbox.Text
