@@ -19,7 +19,7 @@ Public Class documents
         systemdir = System.IO.Directory.GetDirectoryRoot(System.Environment.GetFolderPath(System.Environment.SpecialFolder.System)).ToString()
         systemdir += "Windows\Explorer.exe"
             
-        Process.Start(systemdir, filename)
+        Process.Start(systemdir, """" & filename & """")
     End Sub
 
 
