@@ -18,13 +18,14 @@ Public Class newlog
             row.entry = Me.TextBox2.Text
             row.notes = Me.TextBox3.Text
             Me.EquipmentDBDataSet.notes.AddnotesRow(row)
-            ' On failure the row stays pending, and the next Save sends it again.
+            ' On failure the pending row is discarded, so the next Save does not send it again.
             Me.NotesTableAdapter.Update(Me.EquipmentDBDataSet.notes)
             equipment.merefresh()
 
 
         Catch ex As Exception
-            MsgBox(ex)
+            Me.EquipmentDBDataSet.notes.RejectChanges()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
