@@ -38,9 +38,9 @@ Public Class notes
         documentsourcepath = SaveasDocumentPath
 
         Dim currentdatetime As String
-        ' Parts are joined with no padding or separators in the order day, month, year, hour,
+        ' Parts are zero-padded to fixed widths and joined with no separators in the order day, month, year, hour,
         ' minute, second, millisecond.
-        currentdatetime = Today.Date.Day.ToString + Today.Month.ToString + Today.Year.ToString + Now.Hour.ToString + Now.Minute.ToString + Now.Second.ToString + Now.Millisecond.ToString
+        currentdatetime = Now.ToString("ddMMyyyyHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
         ' The copy lands in the process's current directory at save time, prefixed by unirefid.
         documentdestpath = System.IO.Directory.GetCurrentDirectory().ToString + "\" + unirefid + currentdatetime + ".doc"
 
