@@ -190,6 +190,10 @@ Partial Class qualifications
         Me.expdat.Size = New System.Drawing.Size(249, 20)
         Me.expdat.TabIndex = 16
         '
+        'DocumentFileDialog1
+        '
+        Me.DocumentFileDialog1.CheckFileExists = True
+        '
         'BindingSource1
         '
         Me.BindingSource1.DataMember = "documentinfo"
