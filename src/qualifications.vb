@@ -41,12 +41,11 @@ Public Class qualifications
 
     Private Sub DocumentFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles DocumentFileDialog1.FileOk
         documentsourcepath = DocumentFileDialog1.FileName
-        Dim Generator As System.Random = New System.Random()
-        ' Next(1, 200) returns 1 to 199; ID A7 and 42 give Documents\A7-42.doc, and a repeated
-        ' number replaces that file.
-        Dim strRandom As String = Generator.Next(1, 200)
+        ' A new GUID gives each file its own name, e.g. Documents\A7-<guid>.jpg for ID A7, so
+        ' no earlier file is replaced.
+        Dim strRandom As String = System.Guid.NewGuid().ToString("N")
         documentdestinationpath = System.IO.Directory.GetCurrentDirectory().ToString() + strRandom + ".jpg"
-        curdir = System.IO.Directory.GetParent(System.Windows.Forms.Application.ExecutablePath.ToString()).ToString() & "\Data\Documents\" & idbox.Text & "-" & strRandom & ".doc"
+        curdir = System.IO.Directory.GetParent(System.Windows.Forms.Application.ExecutablePath.ToString()).ToString() & "\Data\Documents\" & idbox.Text & "-" & strRandom & ".jpg"
         MsgBox(curdir)
         ' If the copy throws, no documentinfo row is added.
         System.IO.File.Copy(documentsourcepath, curdir, True)
