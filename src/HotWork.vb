@@ -7,6 +7,7 @@ Public Class HotWork
             workpermit.mereload()
             Me.Close()
         Catch ex As Exception
+            Me.MsPermitDbDataSet.hotpermit.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub

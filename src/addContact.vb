@@ -80,7 +80,8 @@ Public Class addContact
 
             Me.Close()
         Catch ex As Exception
-            MsgBox(ex)
+            MsHRDataSet.contact.RejectChanges()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -110,7 +111,12 @@ Public Class addContact
         MsHRDataSet.documentinfo.AdddocumentinfoRow(doc)
         ' Written at once, so document rows exist under this staff ID even if the contact is never
         ' saved.
-        DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
+        Try
+            DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
+        Catch
+            doc.RejectChanges()
+            Throw
+        End Try
     End Sub
     Private Sub cancelbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelbox.Click
         photobox.Image = photobox.InitialImage

@@ -8,7 +8,12 @@ Public Class laborsearch
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         ' Cells by column order: 0 refid, 1 name, 2 position (the labour row's title).
         Me.MsDataDataSet.laborTB.AddlaborTBRow(taskidf, DataGridView1.CurrentRow.Cells(0).Value.ToString, DataGridView1.CurrentRow.Cells(1).Value.ToString, DataGridView1.CurrentRow.Cells(2).Value.ToString)
-        Me.LaborTBTableAdapter.Update(Me.MsDataDataSet.laborTB)
+        Try
+            Me.LaborTBTableAdapter.Update(Me.MsDataDataSet.laborTB)
+        Catch
+            Me.MsDataDataSet.laborTB.RejectChanges()
+            Throw
+        End Try
         AddLabor.merefresh()
     End Sub
 

@@ -57,7 +57,12 @@ Public Class notes
 
 
         MsHRDataSet.documentinfo.AdddocumentinfoRow(documentdatarowvariable)
-        DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
+        Try
+            DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
+        Catch
+            documentdatarowvariable.RejectChanges()
+            Throw
+        End Try
 
 
     End Sub

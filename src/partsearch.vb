@@ -8,7 +8,12 @@ Public Class partsearch
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         ' Cells by column order: 1 descriptions, 2 partnumber. Nothing is used yet.
         Me.MsDataDataSet.partused.AddpartusedRow(publicrefid, DataGridView1.CurrentRow.Cells(1).Value.ToString, DataGridView1.CurrentRow.Cells(2).Value.ToString, qtyneededbox.Value.ToString, "0")
-        Me.PartusedTableAdapter.Update(Me.MsDataDataSet.partused)
+        Try
+            Me.PartusedTableAdapter.Update(Me.MsDataDataSet.partused)
+        Catch
+            Me.MsDataDataSet.partused.RejectChanges()
+            Throw
+        End Try
         AddParts.merefresh()
     End Sub
 

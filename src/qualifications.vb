@@ -20,7 +20,12 @@ Public Class qualifications
         ' The row must be added to the table before Update, which writes only pending changes to
         ' the database.
         MsHRDataSet.qualification.AddqualificationRow(row1)
-        QualificationTableAdapter.Update(MsHRDataSet.qualification)
+        Try
+            QualificationTableAdapter.Update(MsHRDataSet.qualification)
+        Catch
+            row1.RejectChanges()
+            Throw
+        End Try
         contact.Refresh()
         ' Refill the contact form's table so the new qualification shows there.
         contact.QualificationTableAdapter.Fill(contact.MsHRDataSet.qualification)
@@ -53,7 +58,12 @@ Public Class qualifications
         row.refid = idbox.Text
         row.filename = curdir
         MsHRDataSet.documentinfo.AdddocumentinfoRow(row)
-        DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
+        Try
+            DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
+        Catch
+            row.RejectChanges()
+            Throw
+        End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -16,7 +16,12 @@ Public Class witnessreports
         newwitness.witdatereported = datereportedbox.Text
 
         MsDataDataSet.witness.AddwitnessRow(newwitness)
-        WitnessTableAdapter.Update(MsDataDataSet.witness)
+        Try
+            WitnessTableAdapter.Update(MsDataDataSet.witness)
+        Catch
+            newwitness.RejectChanges()
+            Throw
+        End Try
         MsgBox("Witness Report Saved")
     End Sub
 End Class
