@@ -99,7 +99,7 @@ Public Class WorkRequest
             mereload()
             Home.formreloadme()
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
