@@ -320,7 +320,7 @@ Partial Class NewSchedule
         '
         'personnel3box
         '
-        Me.personnel3box.DataSource = Me.ContactBindingSource
+        Me.personnel3box.DataSource = New System.Windows.Forms.BindingSource(Me.MsHRDataSet, "contact")
         Me.personnel3box.DisplayMember = "name"
         Me.personnel3box.FormattingEnabled = True
         Me.personnel3box.Location = New System.Drawing.Point(15, 119)
@@ -341,7 +341,7 @@ Partial Class NewSchedule
         '
         'personnel2box
         '
-        Me.personnel2box.DataSource = Me.ContactBindingSource
+        Me.personnel2box.DataSource = New System.Windows.Forms.BindingSource(Me.MsHRDataSet, "contact")
         Me.personnel2box.DisplayMember = "name"
         Me.personnel2box.FormattingEnabled = True
         Me.personnel2box.Location = New System.Drawing.Point(15, 73)

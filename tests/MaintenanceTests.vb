@@ -23,9 +23,14 @@ Public Class MaintenanceTests
 
     <Fact>
     Public Sub ATaskScheduledForTodayShowsInTheListAndOnHome()
+        Dim people = NewStaff()
         Dim list = OpenList()
         list.NewButton.PerformClick()
         Dim form = Forms.NewSchedule
+        Dim pickers = {form.personnel1box, form.personnel2box, form.personnel3box}
+        For i = 0 To 2
+            pickers(i).SelectedIndex = pickers(i).FindStringExact(people(i))
+        Next
         form.frequencybox.SelectedItem = "Daily"
         form.schedulestartdate.Value = Date.Today.AddDays(-1)
         form.reccurenceendbox.Value = Date.Today.AddDays(-1)
@@ -33,6 +38,7 @@ Public Class MaintenanceTests
         Assert.Equal({"New Task Scheduled, Successfully"}, Answer(Sub() form.Button1.PerformClick()))
         Assert.True(Shows(list.DataGridView1, "taskid", id))
         Assert.True(Shows(Forms.Home.DataGridView1, "taskid", id))
+        Assert.Equal(people, Query(Data, "SELECT Personnel1, personnel2, Personnel3 FROM schedule WHERE taskid = @p0", id).Rows(0).ItemArray)
     End Sub
 
     <Fact>
