@@ -189,7 +189,7 @@ Partial Class AddNewPart
         '
         'primaryvendorbox
         '
-        Me.primaryvendorbox.DataSource = Me.PartsBindingSource
+        Me.primaryvendorbox.DataSource = New System.Windows.Forms.BindingSource(Me.PartsDataSet, "parts")
         Me.primaryvendorbox.DisplayMember = "primaryvendor"
         Me.primaryvendorbox.FormattingEnabled = True
         Me.primaryvendorbox.Location = New System.Drawing.Point(116, 270)
@@ -204,7 +204,7 @@ Partial Class AddNewPart
         '
         'storagebox
         '
-        Me.storagebox.DataSource = Me.PartsBindingSource
+        Me.storagebox.DataSource = New System.Windows.Forms.BindingSource(Me.PartsDataSet, "parts")
         Me.storagebox.DisplayMember = "storagelocation"
         Me.storagebox.FormattingEnabled = True
         Me.storagebox.Location = New System.Drawing.Point(116, 329)
@@ -215,7 +215,7 @@ Partial Class AddNewPart
         '
         'classificationbox
         '
-        Me.classificationbox.DataSource = Me.PartsBindingSource
+        Me.classificationbox.DataSource = New System.Windows.Forms.BindingSource(Me.PartsDataSet, "parts")
         Me.classificationbox.DisplayMember = "classification"
         Me.classificationbox.FormattingEnabled = True
         Me.classificationbox.Location = New System.Drawing.Point(116, 385)

@@ -26,6 +26,20 @@ Public Class PartsTests
     End Sub
 
     <Fact>
+    Public Sub EachListKeepsTheValueChosenInIt()
+        Dim id = Guid.NewGuid().ToString("N")
+        For Each part In {"A", "B"}
+            Query("partsConnectionString", "INSERT INTO parts (refid, manufacturer, primaryvendor) VALUES (@p0, @p1, @p2)", part & id, "Maker " & part & id, "Vendor " & part & id)
+        Next
+        Dim add = OpenAddNewPart(id, "1")
+        add.manufacturerbox.SelectedIndex = add.manufacturerbox.FindStringExact("Maker A" & id)
+        add.primaryvendorbox.SelectedIndex = add.primaryvendorbox.FindStringExact("Vendor B" & id)
+        add.SubmitButton.PerformClick()
+        Dim row = Query("partsConnectionString", "SELECT manufacturer, primaryvendor FROM parts WHERE refid = @p0", id).Rows(0)
+        Assert.Equal({"Maker A" & id, "Vendor B" & id}, row.ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub InventoryReportShowsThePartsRows()
         Dim id = Guid.NewGuid().ToString("N")
         Query("partsConnectionString", "INSERT INTO parts (refid, descriptions, qtyinstock) VALUES (@p0, @p1, @p2)", id, "filter", 4)
