@@ -24,7 +24,11 @@ Public Class equipment
             EquipmentsTableAdapter.DeleteQuery(DataGridView1.CurrentRow.Cells(0).Value.ToString)
             Me.EquipmentsTableAdapter.Fill(Me.EquipmentDBDataSet.equipments)
         Catch ex As Exception
-            MsgBox("Please Make a Selection first")
+            If DataGridView1.CurrentRow Is Nothing OrElse DataGridView1.CurrentRow.IsNewRow Then
+                MsgBox("Please Make a Selection first")
+            Else
+                MsgBox(ex.Message)
+            End If
         End Try
     End Sub
 
