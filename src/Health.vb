@@ -43,12 +43,7 @@ Public Class Health
         MsHRDataSet.healthRecord.AddhealthRecordRow(nrow)
         ' If Update throws, Close is skipped and the added row is taken back out of the dataset,
         ' so another Save sends only the new row.
-        Try
-            HealthRecordTableAdapter.Update(MsHRDataSet.healthRecord)
-        Catch
-            nrow.RejectChanges()
-            Throw
-        End Try
+        UpdateOrReject(MsHRDataSet.healthRecord, Sub() HealthRecordTableAdapter.Update(MsHRDataSet.healthRecord))
         Close()
 
 

@@ -111,12 +111,7 @@ Public Class addContact
         MsHRDataSet.documentinfo.AdddocumentinfoRow(doc)
         ' Written at once, so document rows exist under this staff ID even if the contact is never
         ' saved.
-        Try
-            DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
-        Catch
-            doc.RejectChanges()
-            Throw
-        End Try
+        UpdateOrReject(MsHRDataSet.documentinfo, Sub() DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo))
     End Sub
     Private Sub cancelbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cancelbox.Click
         photobox.Image = photobox.InitialImage

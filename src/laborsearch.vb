@@ -9,12 +9,7 @@ Public Class laborsearch
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ' Cells by column order: 0 refid, 1 name, 2 position (the labour row's title).
         Me.MsDataDataSet.laborTB.AddlaborTBRow(taskidf, DataGridView1.CurrentRow.Cells(0).Value.ToString, DataGridView1.CurrentRow.Cells(1).Value.ToString, DataGridView1.CurrentRow.Cells(2).Value.ToString)
-        Try
-            Me.LaborTBTableAdapter.Update(Me.MsDataDataSet.laborTB)
-        Catch
-            Me.MsDataDataSet.laborTB.RejectChanges()
-            Throw
-        End Try
+        UpdateOrReject(Me.MsDataDataSet.laborTB, Sub() Me.LaborTBTableAdapter.Update(Me.MsDataDataSet.laborTB))
         AddLabor.merefresh()
     End Sub
 

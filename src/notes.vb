@@ -57,12 +57,7 @@ Public Class notes
 
 
         MsHRDataSet.documentinfo.AdddocumentinfoRow(documentdatarowvariable)
-        Try
-            DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
-        Catch
-            documentdatarowvariable.RejectChanges()
-            Throw
-        End Try
+        UpdateOrReject(MsHRDataSet.documentinfo, Sub() DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo))
 
 
     End Sub

@@ -9,12 +9,7 @@ Public Class partsearch
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ' Cells by column order: 1 descriptions, 2 partnumber. Nothing is used yet.
         Me.MsDataDataSet.partused.AddpartusedRow(publicrefid, DataGridView1.CurrentRow.Cells(1).Value.ToString, DataGridView1.CurrentRow.Cells(2).Value.ToString, qtyneededbox.Value.ToString, "0")
-        Try
-            Me.PartusedTableAdapter.Update(Me.MsDataDataSet.partused)
-        Catch
-            Me.MsDataDataSet.partused.RejectChanges()
-            Throw
-        End Try
+        UpdateOrReject(Me.MsDataDataSet.partused, Sub() Me.PartusedTableAdapter.Update(Me.MsDataDataSet.partused))
         AddParts.merefresh()
     End Sub
 

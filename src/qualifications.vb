@@ -20,12 +20,7 @@ Public Class qualifications
         ' The row must be added to the table before Update, which writes only pending changes to
         ' the database.
         MsHRDataSet.qualification.AddqualificationRow(row1)
-        Try
-            QualificationTableAdapter.Update(MsHRDataSet.qualification)
-        Catch
-            row1.RejectChanges()
-            Throw
-        End Try
+        UpdateOrReject(MsHRDataSet.qualification, Sub() QualificationTableAdapter.Update(MsHRDataSet.qualification))
         contact.Refresh()
         ' Refill the contact form's table so the new qualification shows there.
         contact.QualificationTableAdapter.Fill(contact.MsHRDataSet.qualification)
@@ -58,12 +53,7 @@ Public Class qualifications
         row.refid = idbox.Text
         row.filename = curdir
         MsHRDataSet.documentinfo.AdddocumentinfoRow(row)
-        Try
-            DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo)
-        Catch
-            row.RejectChanges()
-            Throw
-        End Try
+        UpdateOrReject(MsHRDataSet.documentinfo, Sub() DocumentinfoTableAdapter.Update(MsHRDataSet.documentinfo))
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -16,12 +16,7 @@ Public Class witnessreports
         newwitness.witdatereported = datereportedbox.Text
 
         MsDataDataSet.witness.AddwitnessRow(newwitness)
-        Try
-            WitnessTableAdapter.Update(MsDataDataSet.witness)
-        Catch
-            newwitness.RejectChanges()
-            Throw
-        End Try
+        UpdateOrReject(MsDataDataSet.witness, Sub() WitnessTableAdapter.Update(MsDataDataSet.witness))
         MsgBox("Witness Report Saved")
     End Sub
 End Class
