@@ -57,10 +57,12 @@ Public Class NewSchedule
                 ' 4/3/2010 09:00 gives 3. If the end date is before the start, the value is
                 ' negative.
                 diff = diff3.Days
-                number5 = Int(diff / 28)
+                ' Whole months in the span: one less where the last monthly date falls after the end.
+                number5 = (y30.Year - x30.Year) * 12 + y30.Month - x30.Month
+                If x30.AddMonths(number5) > y30 Then number5 = number5 - 1
 
                 ' The end value of a For loop is read once on entry, so reusing number5 as both
-                ' counter and bound still gives one pass per whole 28 days, plus one. A negative
+                ' counter and bound still gives one pass per whole month, plus one. A negative
                 ' span gives none.
                 For number5 = 0 To number5
 
@@ -106,8 +108,9 @@ Public Class NewSchedule
 
 
                     i.completedstatus = "uncompleted"
-                    ' Steps a fixed 28 days per row, e.g. 17/3/2010 becomes 14/4/2010.
-                    x30 = x30.AddDays(28)
+                    ' Each row is a whole number of months after the start, e.g. 31/1/2010 gives
+                    ' 28/2/2010, then 31/3/2010.
+                    x30 = x31.AddMonths(number5 + 1)
                     Dim r2 As New Random()
                     Dim randomNumber124 As Integer
                     ' Next excludes its upper bound, so the suffix ranges from 111 to 9999998.
