@@ -5,6 +5,9 @@ Public Class NewSchedule
     ''' </summary>
     Public schedulenddate As String
     Public status As String
+    ' One generator for every ID suffix the form draws: Randoms made within one clock tick share
+    ' a seed and would draw the same suffix.
+    Private ReadOnly idgenerator As New Random()
     Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
 
     End Sub
@@ -111,7 +114,7 @@ Public Class NewSchedule
                     ' Each row is a whole number of months after the start, e.g. 31/1/2010 gives
                     ' 28/2/2010, then 31/3/2010.
                     x30 = x31.AddMonths(number5 + 1)
-                    Dim r2 As New Random()
+                    Dim r2 As Random = idgenerator
                     Dim randomNumber124 As Integer
                     ' Next excludes its upper bound, so the suffix ranges from 111 to 9999998.
                     randomNumber124 = r2.Next(111, 9999999)
@@ -202,7 +205,7 @@ Public Class NewSchedule
                     ' The date is advanced before nextdate is built, so even the first row's next
                     ' run is one day after the scheduled start.
                     x3 = x3.AddDays(1)
-                    Dim r1 As New Random()
+                    Dim r1 As Random = idgenerator
                     Dim randomNumber111 As Integer
                     randomNumber111 = r1.Next(111, 9999999)
 
@@ -281,7 +284,7 @@ Public Class NewSchedule
 
                     ' Steps 7 days per row, e.g. 17/3/2010 becomes 24/3/2010.
                     x6 = x6.AddDays(7)
-                    Dim r2 As New Random()
+                    Dim r2 As Random = idgenerator
                     Dim randomNumber112 As Integer
                     randomNumber112 = r2.Next(111, 9999999)
 
@@ -366,7 +369,7 @@ Public Class NewSchedule
 
                     i.completedstatus = "uncompleted"
                     x61 = x61.AddYears(years)
-                    Dim rt2 As New Random()
+                    Dim rt2 As Random = idgenerator
                     Dim randomNumber125 As Integer
                     randomNumber125 = rt2.Next(111, 9999999)
 
@@ -450,7 +453,7 @@ Public Class NewSchedule
 
                     i.completedstatus = "uncompleted"
                     x42 = x42.AddDays(7 * weeks)
-                    Dim r4 As New Random()
+                    Dim r4 As Random = idgenerator
                     Dim randomNumber126 As Integer
                     randomNumber126 = r4.Next(111, 9999999)
 
@@ -531,7 +534,7 @@ Public Class NewSchedule
 
                     i.completedstatus = "uncompleted"
                     x43 = x43.AddDays(days)
-                    Dim r8 As New Random()
+                    Dim r8 As Random = idgenerator
                     Dim randomNumber128 As Integer
                     randomNumber128 = r8.Next(111, 9999999)
 
@@ -585,7 +588,7 @@ Public Class NewSchedule
         ' Update writes back. ClearBeforeFill is set, so Fill replaces the rows instead of
         ' appending.
         Me.ScheduleTableAdapter.Fill(Me.MsDataDataSet.schedule)
-        Dim r As New Random()
+        Dim r As Random = idgenerator
         Dim randomNumber As Integer
         randomNumber = r.Next(111, 9999999)
         ' The ID is year, day and month with no padding, then a dash and the random suffix.
