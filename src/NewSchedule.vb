@@ -38,6 +38,7 @@ Public Class NewSchedule
         ' No separator is inserted, so a count of 3 and "Days" are stored as "3Days".
         schedulenddate = duration1.Value.ToString + "" + duration2.Text
         Dim number5 As Integer
+        Dim savedid As String = taskIDbox.Text
         Select Case status
 
             Case "Monthly"
@@ -134,7 +135,6 @@ Public Class NewSchedule
                     ScheduleTableAdapter.Update(MsDataDataSet.schedule)
                     ' After the pause the box gets a new ID. Only the first row carries the ID
                     ' that was on screen, and each later row uses the one made on the pass before.
-                    ' When the loop ends, the box holds an ID that no saved row uses.
                     System.Threading.Thread.Sleep(10)
                     'generate id
                     taskIDbox.Text = Now.Date.Year.ToString + Now.Date.Day.ToString + Now.Date.Month.ToString + "-" + randomNumber124.ToString
@@ -556,6 +556,8 @@ Public Class NewSchedule
                 MsgBox("New Task Scheduled, Successfully", MsgBoxStyle.Information)
 
         End Select
+        ' The box shows the first saved row's ID again, so labour and parts added next go to it.
+        taskIDbox.Text = savedid
         Button1.Enabled = True
 
         ' Both default form instances are reloaded after every click, whether or not any rows were
@@ -567,7 +569,7 @@ Public Class NewSchedule
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' The ID is set on the default AddLabor instance before Show. After a save, the box holds
-        ' the newly generated ID, not one used by the saved rows.
+        ' the first saved row's ID.
         AddLabor.taskidme = taskIDbox.Text
         AddLabor.Show()
     End Sub

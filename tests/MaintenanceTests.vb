@@ -146,6 +146,7 @@ Public Class MaintenanceTests
         Dim saved = Query(Data, "SELECT taskid, nextrun, recurrencefreq, completedstatus FROM schedule WHERE tasktype = @p0", kind).Rows.Cast(Of DataRow)().ToList()
         Assert.Equal(nextruns.Split(" "c), saved.Select(Function(r) CStr(r("nextrun"))))
         Assert.Equal(id, saved(0)("taskid"))
+        Assert.Equal(id, form.taskIDbox.Text)
         Assert.All(saved, Sub(r) Assert.Equal({frequency, "uncompleted"}, {r("recurrencefreq"), r("completedstatus")}))
     End Sub
 
