@@ -473,6 +473,7 @@ Partial Class NewSchedule
         'NumericUpDown1
         '
         Me.NumericUpDown1.Location = New System.Drawing.Point(15, 100)
+        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(211, 20)
         Me.NumericUpDown1.TabIndex = 8

@@ -130,6 +130,7 @@ Public Class MaintenanceTests
     <InlineData("Monthly", 0, "31/1/2027", "31/3/2027", "28/2/2027 31/3/2027 30/4/2027")>
     <InlineData("Yearly", 0, "15/12/2025", "15/12/2028", "15/12/2026 15/12/2027 15/12/2028 15/12/2029")>
     <InlineData("Every XX Days", 3, "17/11/2026", "26/11/2026", "20/11/2026 23/11/2026 26/11/2026 29/11/2026")>
+    <InlineData("Every XX Days", 0, "17/11/2026", "19/11/2026", "18/11/2026 19/11/2026 20/11/2026")>
     <InlineData("Every XX Weeks", 2, "1/12/2026", "29/12/2026", "15/12/2026 29/12/2026 12/1/2027")>
     <InlineData("Every XX Years", 2, "15/12/2025", "14/12/2029", "15/12/2027 15/12/2029")>
     Public Sub EachFrequencySavesItsRowsAndNextRuns(frequency As String, interval As Integer, start As String, ends As String, nextruns As String)
@@ -138,7 +139,8 @@ Public Class MaintenanceTests
         Dim kind = Guid.NewGuid().ToString("N")
         form.tasktypebox.Text = kind
         form.frequencybox.SelectedItem = frequency
-        form.NumericUpDown1.Value = interval
+        ' An interval of 0 leaves the box as the form opens it.
+        If interval > 0 Then form.NumericUpDown1.Value = interval
         form.schedulestartdate.Value = Date.ParseExact(start, "d/M/yyyy", Nothing)
         form.reccurenceendbox.Value = Date.ParseExact(ends, "d/M/yyyy", Nothing)
         Dim id = form.taskIDbox.Text
